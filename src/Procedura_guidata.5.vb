@@ -37,8 +37,6 @@ Partial Public Class Procedura_guidata
     '@@@</GestoreFinestreEasy>
 #End Region
 
-    Public Declare Function GetActiveWindow Lib "user32.dll" () As Long
-
 #Region "EasySet"
     Private Sub loadCfgDefFromFile()
         Try

@@ -44,13 +44,6 @@ Partial Public Class Procedura_guidata
 
     ' Tipo grafico
 
-    ' Librerie per finestra senza barra del titolo
-    <System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="GetActiveWindow", _
-        CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True, _
-        ExactSpelling:=True)> _
-    Public Shared Function GetActiveWindow() As Long
-    End Function
-
     ' Section e relative key per il file INI
 
     ' Procedure
