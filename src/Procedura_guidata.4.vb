@@ -84,7 +84,7 @@ Partial Public Class Procedura_guidata
             ' cold-junction choice carries over when switching between thermocouple types. All
             ' four fields are shown: temperature plus compensated, uncompensated and cold-junction
             ' voltage.
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC J)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -100,7 +100,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -210, 1200)
         ElseIf (type_inp = 4) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC K)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -116,7 +116,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1372)
         ElseIf (type_inp = 5) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC R)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -132,7 +132,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -50, 1768)
         ElseIf (type_inp = 6) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC S)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -149,7 +149,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -50, 1768)
         ElseIf (type_inp = 7) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC T)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -165,7 +165,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 400)
         ElseIf (type_inp = 8) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC B)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -182,7 +182,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 1820)
         ElseIf (type_inp = 9) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC E)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -198,7 +198,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1000)
         ElseIf (type_inp = 10) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC N)"
             Label_MisuraScalata2.Text = My.Resources.TensioneCompensata
             Label_MisuraScalata3.Text = My.Resources.TensioneNonCompensata
@@ -217,7 +217,7 @@ Partial Public Class Procedura_guidata
             ' resistance fields are shown. Here 11 shows the resistance alone, 12 adds
             ' ResistenzaFilo1 and 13 adds ResistenzaFilo2 as well. The same pattern repeats for NI
             ' 100 (14 to 16), PT 500 (17 to 19) and PT 1000 (20 to 22).
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 100)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = ""
@@ -233,7 +233,7 @@ Partial Public Class Procedura_guidata
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 12) Then
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 100)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
@@ -251,7 +251,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 13) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 100)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
@@ -267,7 +267,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 14) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(NI 100)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = ""
@@ -283,7 +283,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -60, 250)
         ElseIf (type_inp = 15) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(NI 100)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
@@ -300,7 +300,7 @@ Partial Public Class Procedura_guidata
         ElseIf (type_inp = 16) Then
 
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(NI 100)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
@@ -316,7 +316,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -60, 250)
         ElseIf (type_inp = 17) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 500)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = ""
@@ -332,7 +332,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 18) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 500)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
@@ -348,7 +348,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 19) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 500)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
@@ -364,7 +364,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 20) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 1000)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = ""
@@ -380,7 +380,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 21) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 1000)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
@@ -396,7 +396,7 @@ Partial Public Class Procedura_guidata
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
         ElseIf (type_inp = 22) Then
 
-            UnitaMisura_Ingresso = "�C"
+            UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 1000)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
             Label_MisuraScalata3.Text = My.Resources.ResistenzaFilo1
