@@ -85,7 +85,7 @@ Partial Public Class Procedura_guidata
                 TextBox_LimitiUscita.Text = "0 mA - 21 mA"
             End If
         Else
-            TextBox_LimitiUscita.Text = Parametri(19).ValoreSet.ToString("0,00") & UnitaMisura_Uscita1 & " - " & Parametri(18).ValoreSet.ToString("0,00") & UnitaMisura_Uscita1
+            TextBox_LimitiUscita.Text = Parametri(19).ValoreSet.ToString("0.00") & UnitaMisura_Uscita1 & " - " & Parametri(18).ValoreSet.ToString("0.00") & UnitaMisura_Uscita1
         End If
 
         ' This overrides the enable state of DratefenGroupBox_PID set at the top. The box ends up

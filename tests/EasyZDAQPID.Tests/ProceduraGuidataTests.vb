@@ -2,6 +2,10 @@ Imports Xunit
 
 Public Class ProceduraGuidataTests
 
+    ' Where stubs/instrument.sh puts the stand-in controller.
+    Private Const InstrumentPort As String = "/dev/ttyUSB90"
+    Private Const InstrumentAddress As Integer = 3
+
     ''' <summary>The wizard as the start makes it: the main form from My.Forms, shown.</summary>
     Private Shared Function OpenWizard() As Procedura_guidata
         Dim wizard As Procedura_guidata = Global.EasyZDAQPID.My.MyProject.Forms.Procedura_guidata
@@ -9,14 +13,18 @@ Public Class ProceduraGuidataTests
         Return wizard
     End Function
 
-    ''' <summary>Answers with OK every message box the wizard opens while the test runs.</summary>
-    Private Shared Function AnswerMessages() As Timer
+    ''' <summary>
+    ''' Answers with OK every message box the wizard opens while the test runs, and adds its text
+    ''' to shown.
+    ''' </summary>
+    Private Shared Function AnswerMessages(Optional shown As List(Of String) = Nothing) As Timer
         Dim answering As New Timer With {.Interval = 50}
         AddHandler answering.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
                     Dim message = TryCast(f, frmVisualizzaMessaggio)
                     If message IsNot Nothing AndAlso message.Visible Then
+                        If shown IsNot Nothing Then shown.Add(message.TextBoxMessaggio.Text)
                         message.ButtonOk.PerformClick()
                         Exit For
                     End If
@@ -37,6 +45,87 @@ Public Class ProceduraGuidataTests
         Assert.Same(wizard.TabPage2, wizard.Tab.TabPages(0))
         Return wizard
     End Function
+
+    ''' <summary>
+    ''' Lets the wizard's timers run until the condition holds, for 20 s at most. A hidden modal
+    ''' window runs the message loop: the live test's 1 ms timer keeps DoEvents from returning.
+    ''' </summary>
+    Private Shared Sub WaitUntil(condition As Func(Of Boolean))
+        Dim limit = Now.AddSeconds(20)
+        Using waiting As New Form With {.ShowInTaskbar = False, .Opacity = 0, .StartPosition = FormStartPosition.Manual, .Location = New Drawing.Point(-1000, -1000)},
+              checking As New Timer With {.Interval = 20}
+            AddHandler checking.Tick, Sub() If condition() OrElse Now > limit Then waiting.Close()
+            checking.Start()
+            If Not condition() Then waiting.ShowDialog()
+        End Using
+        Assert.True(condition())
+    End Sub
+
+    ''' <summary>Next, Manual connection, the stand-in's port at 9600 baud without parity, the address, Next.</summary>
+    Private Shared Sub ConnectManually(wizard As Procedura_guidata, address As Integer, Optional shown As List(Of String) = Nothing)
+        wizard.btnAvanti.PerformClick()
+        wizard.btnRicercaMan.PerformClick()
+        Assert.Same(wizard.TabPage6, wizard.Tab.TabPages(0))
+        wizard.cmbModbusCom.SelectedItem = InstrumentPort
+        wizard.cmbModbusBaud.SelectedIndex = 3
+        wizard.numModbusAddr.Value = address
+        Using answering = AnswerMessages(shown)
+            wizard.btnAvanti.PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>Connected to the stand-in, Modify configuration, Load from the instrument: page 9.</summary>
+    Private Shared Function OpenConfigurationFromTheInstrument() As Procedura_guidata
+        Dim wizard = OpenWizard()
+        ConnectManually(wizard, InstrumentAddress)
+        wizard.btnModCfg.PerformClick()
+        Using answering = AnswerMessages()
+            wizard.btnLoadStrum.PerformClick()
+        End Using
+        Assert.Same(wizard.TabPage29, wizard.Tab.TabPages(0))
+        Return wizard
+    End Function
+
+    ''' <summary>Connected to the stand-in, Test configuration: page 10 once the first reading is shown.</summary>
+    Private Shared Function OpenLiveTest() As Procedura_guidata
+        Dim wizard = OpenWizard()
+        ConnectManually(wizard, InstrumentAddress)
+        Dim shown As New List(Of String)
+        Using answering = AnswerMessages(shown)
+            wizard.btnTestCfg.PerformClick()
+            Assert.Same(wizard.TabPage33, wizard.Tab.TabPages(0))
+            WaitUntil(Function() wizard.tbMisuraScalata1.Text <> "" Or shown.Count > 0)
+        End Using
+        Assert.Equal(New String() {}, shown)
+        Return wizard
+    End Function
+
+    ''' <summary>
+    ''' Registers of the stand-in controller from first on, written (when values are given) and
+    ''' read through a Modbus master of the test's own, while the wizard's port is closed.
+    ''' </summary>
+    Private Shared Function InstrumentRegisters(first As Integer, count As Integer, Optional values As Integer() = Nothing) As Integer()
+        Dim port As New Controlli.clsSeriale
+        port.Serial_Open(InstrumentPort, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 800, IO.Ports.Handshake.None)
+        Try
+            Dim master As New Controlli.clsModbus With {.Address = InstrumentAddress, .nRetry = 3, .Timeout = 800}
+            master.Modbus_setSerial(port)
+            If values IsNot Nothing Then master.Write_Multiple_Register(first - 40001, count, values)
+            Return master.Read_Holding_Registers(first - 40001, count)
+        Finally
+            port.Serial_Close()
+        End Try
+    End Function
+
+    ''' <summary>All 126 registers, so that a test that writes can put them back.</summary>
+    Private Shared Function SaveInstrument() As Integer()
+        Return InstrumentRegisters(40001, 63).Concat(InstrumentRegisters(40064, 63)).ToArray()
+    End Function
+
+    Private Shared Sub RestoreInstrument(saved As Integer())
+        InstrumentRegisters(40001, 63, saved.Take(63).ToArray())
+        InstrumentRegisters(40064, 63, saved.Skip(63).ToArray())
+    End Sub
 
     <Fact>
     Public Sub OpensOnTheWelcomePageAndMovesWithNextAndBack()
@@ -207,6 +296,191 @@ Public Class ProceduraGuidataTests
             wizard.btnAvanti.PerformClick()
             Assert.Same(wizard.TabPage26, wizard.Tab.TabPages(0))
             Assert.Equal(128 Or 10, wizard.DratefenDipswitchCom.Value)
+        Finally
+            wizard.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AutomaticSearchFindsTheInstrumentAboveAddressOneWithItsFirmware()
+        Dim wizard = OpenWizard()
+        Dim shown As New List(Of String)
+        Try
+            wizard.btnAvanti.PerformClick()
+            Using answering = AnswerMessages(shown)
+                wizard.btnRicercaAut.PerformClick()
+                Assert.Same(wizard.TabPage31, wizard.Tab.TabPages(0))
+                WaitUntil(Function() wizard.Tab.TabPages(0) Is wizard.TabPage27)
+            End Using
+            Assert.Equal("Connected - firmware 2175", wizard.txtStato.Text)
+            Assert.Equal({"Connected to the instrument : " & InstrumentPort & " Addr : 3 Baud : 2400 Parity : None"}, shown)
+            Assert.True(wizard.btnLoadStrum.Enabled)
+        Finally
+            wizard.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StopEndsTheAutomaticSearch()
+        Dim wizard = OpenWizard()
+        Try
+            wizard.btnAvanti.PerformClick()
+            wizard.btnRicercaAut.PerformClick()
+            wizard.btnStopRicAut.PerformClick()
+            Dim limit = Now.AddSeconds(4)
+            While Now < limit
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            End While
+            Assert.Same(wizard.TabPage30, wizard.Tab.TabPages(0))
+            Assert.Equal("Not connected", wizard.txtStato.Text)
+        Finally
+            wizard.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ManualConnectionConnectsOnlyAtTheInstrumentsAddress()
+        Dim wizard = OpenWizard()
+        Dim shown As New List(Of String)
+        Try
+            ConnectManually(wizard, 4, shown)
+            Assert.Equal({"Not connected to the instrument."}, shown)
+            Assert.Same(wizard.TabPage6, wizard.Tab.TabPages(0))
+            Assert.Equal("Not connected", wizard.txtStato.Text)
+
+            wizard.numModbusAddr.Value = InstrumentAddress
+            Using answering = AnswerMessages()
+                wizard.btnAvanti.PerformClick()
+            End Using
+            Assert.Same(wizard.TabPage27, wizard.Tab.TabPages(0))
+            Assert.Equal("Connected - firmware 2175", wizard.txtStato.Text)
+        Finally
+            wizard.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FirmwareBelow2172IsRefused()
+        Dim saved = SaveInstrument()
+        Dim wizard = OpenWizard()
+        Dim shown As New List(Of String)
+        Try
+            InstrumentRegisters(40002, 1, {2171})
+            ConnectManually(wizard, InstrumentAddress, shown)
+            Assert.Equal({"The firmware release of the instrument is too old for this program."}, shown)
+            Assert.Same(wizard.TabPage6, wizard.Tab.TabPages(0))
+            Assert.Equal("Not connected", wizard.txtStato.Text)
+        Finally
+            wizard.Dispose()
+            RestoreInstrument(saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReadingFromTheInstrumentFillsThePages()
+        Dim wizard = OpenConfigurationFromTheInstrument()
+        Try
+            Assert.Equal(4, wizard.CmbBoxInputType.SelectedIndex)     ' thermocouple K
+            Assert.Equal(400D, wizard.nudFineScala1.Value)
+            Assert.Equal(1, wizard.ComboBox_ColdJunction.SelectedIndex)
+            Assert.Equal(5, wizard.TrackBar_Filtraggio.Value)
+            Assert.Equal(2, wizard.ComboBoxTipoUscita1.SelectedIndex)  ' 4-20 mA
+            Assert.Equal(18D, wizard.NumericUpDown_Tosatura1Sup.Value)
+            Assert.Equal(3.5D, wizard.NumericUpDown_Fault1.Value)
+            Assert.Equal(50D, wizard.NumericUpDown_SetSetpoint.Value)
+            Assert.Equal(20D, wizard.NumericUpDown_SetProporzionale.Value)
+            Assert.Equal(30D, wizard.NumericUpDown_SetIntegrale.Value)
+            Assert.Equal(25D, wizard.NumericUpDown_ResetManuale.Value)
+            Assert.Equal(10D, wizard.NumericUpDownSlowrate.Value)
+            Assert.Equal(3D, wizard.NumericUpDownModbusNewAddr.Value)
+            Assert.Equal(3, wizard.ComboBoxNewBaud.SelectedIndex)      ' 9600 baud
+            Assert.Equal(5D, wizard.NumericUpDownDelay.Value)
+        Finally
+            wizard.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SendingPutsTheEditedValuesIntoTheInstrument()
+        Dim saved = SaveInstrument()
+        Dim wizard = OpenConfigurationFromTheInstrument()
+        Try
+            wizard.btnChangeCfg.PerformClick()
+            wizard.nudFineScala1.Value = 600
+            wizard.btnAvanti.PerformClick()
+            wizard.NumericUpDown_SetProporzionale.Value = 35
+            For i = 1 To 4
+                wizard.btnAvanti.PerformClick()
+            Next
+            Assert.Same(wizard.TabPage26, wizard.Tab.TabPages(0))
+            Dim shown As New List(Of String)
+            Using answering = AnswerMessages(shown)
+                wizard.Btn_InviaCfg.PerformClick()
+            End Using
+            Assert.Equal({"Configuration sent to the instrument."}, shown)
+
+            Assert.Equal(600.0F, wizard.getFloat(InstrumentRegisters(40010, 2), 0))
+            Assert.Equal({35}, InstrumentRegisters(40025, 1))
+            Assert.Equal(saved(2), InstrumentRegisters(40003, 1)(0))
+        Finally
+            wizard.Dispose()
+            RestoreInstrument(saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SendingToSeveralInstrumentsWritesTheChosenAddress()
+        Dim saved = SaveInstrument()
+        Dim wizard = OpenConfigurationFromTheInstrument()
+        Try
+            wizard.btnSendMultipleStrum.PerformClick()
+            Assert.Same(wizard.TabPage7, wizard.Tab.TabPages(0))
+            wizard.NumericUpDown_AddressClone.Value = 7
+            Using answering = AnswerMessages()
+                wizard.Button_InviaClone.PerformClick()
+            End Using
+            ' The address is the high byte of 40033; the low byte keeps the parity.
+            Assert.Equal({7 * 256 + (saved(32) And 255)}, InstrumentRegisters(40033, 1))
+        Finally
+            wizard.Dispose()
+            RestoreInstrument(saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LiveTestShowsTheReadingsAndWritesAChangedSetpoint()
+        Dim saved = SaveInstrument()
+        Dim wizard = OpenLiveTest()
+        Try
+            Assert.Equal("100.0 °C (25.0%)", wizard.tbMisuraScalata1.Text)
+            Assert.Equal("12.0 mA (50.0%)", wizard.tbValoreUscita1.Text)
+            Assert.Matches("^\d+\.\d\dmA - \d+\.\d\dmA$", wizard.TextBox_LimitiUscita.Text)
+            Assert.Equal(50D, wizard.NumericUpDown_Setpoint.Value)
+
+            wizard.NumericUpDown_Setpoint.Value = 60
+            wizard.Button_TestCfgInviaParametri.PerformClick()
+            WaitUntil(Function() wizard.getFloat(InstrumentRegisters(40022, 2), 0) = 60.0F)
+        Finally
+            wizard.Dispose()
+            RestoreInstrument(saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TrendWindowOpensWithItsCurves()
+        Dim wizard = OpenLiveTest()
+        Try
+            WaitUntil(Function() wizard.ButtonGrafico.Enabled)
+            wizard.ButtonGrafico.PerformClick()
+            Dim trend = Application.OpenForms.OfType(Of TrendGrafico)().Single()
+            Dim curves = trend.ZedGraph_Trend.GraphPane.CurveList
+            Assert.Equal({"Output percent", "Input percent", "Setpoint"}, curves.Select(Function(c) c.Label.Text))
+            ' Every tick adds a point to each curve: output 50 %, input 25 %, setpoint 50.
+            WaitUntil(Function() curves(0).Points.Count > 2)
+            Assert.Equal(50.0, curves(0).Points(2).Y)
+            Assert.Equal(25.0, curves(1).Points(2).Y)
+            Assert.Equal(50.0, curves(2).Points(2).Y)
         Finally
             wizard.Dispose()
         End Try
