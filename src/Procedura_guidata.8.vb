@@ -349,6 +349,7 @@ Partial Public Class Procedura_guidata
     '------------------------------------------------------------------------------------------------
     '---BURN - CONFIGURAZIONE
     Private Sub ComboBox_BurnAttivo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_BurnAttivo.SelectedIndexChanged
+        If Dim_Parametri_inizializzato Then Parametri(8).ValoreSet = ComboBox_BurnAttivo.SelectedIndex
         If ComboBox_BurnAttivo.SelectedIndex = 0 Then
             DratefenGroupBox_Burn.Enabled = False
         Else

@@ -6,6 +6,12 @@ Public Class ProceduraGuidataTests
     Private Const InstrumentPort As String = "/dev/ttyUSB90"
     Private Const InstrumentAddress As Integer = 3
 
+    Shared Sub New()
+        ' The program looks for default.zdaqpid beside its executable, here the test host; the
+        ' build copied it beside EasyZDAQPID.exe in the tests' output.
+        Procedura_guidata.default_ini = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Procedura_guidata).Assembly.CodeBase).LocalPath), "default.zdaqpid")
+    End Sub
+
     ''' <summary>The wizard as the start makes it: the main form from My.Forms, shown.</summary>
     Private Shared Function OpenWizard() As Procedura_guidata
         Dim wizard As Procedura_guidata = Global.EasyZDAQPID.My.MyProject.Forms.Procedura_guidata
@@ -14,10 +20,10 @@ Public Class ProceduraGuidataTests
     End Function
 
     ''' <summary>
-    ''' Answers with OK every message box the wizard opens while the test runs, and adds its text
-    ''' to shown.
+    ''' Answers every message box the wizard opens while the test runs, with OK (or with Cancel where
+    ''' it has one, when cancel is set), and adds its text to shown.
     ''' </summary>
-    Private Shared Function AnswerMessages(Optional shown As List(Of String) = Nothing) As Timer
+    Private Shared Function AnswerMessages(Optional shown As List(Of String) = Nothing, Optional cancel As Boolean = False) As Timer
         Dim answering As New Timer With {.Interval = 50}
         AddHandler answering.Tick,
             Sub()
@@ -25,7 +31,7 @@ Public Class ProceduraGuidataTests
                     Dim message = TryCast(f, frmVisualizzaMessaggio)
                     If message IsNot Nothing AndAlso message.Visible Then
                         If shown IsNot Nothing Then shown.Add(message.TextBoxMessaggio.Text)
-                        message.ButtonOk.PerformClick()
+                        If cancel AndAlso message.ButtonAnnulla.Visible Then message.ButtonAnnulla.PerformClick() Else message.ButtonOk.PerformClick()
                         Exit For
                     End If
                 Next
@@ -39,9 +45,11 @@ Public Class ProceduraGuidataTests
         Dim wizard = OpenWizard()
         wizard.btnAvanti.PerformClick()
         wizard.btnOffline.PerformClick()
-        Using answering = AnswerMessages()
+        Dim shown As New List(Of String)
+        Using answering = AnswerMessages(shown)
             wizard.btnNuovaCfg.PerformClick()
         End Using
+        Assert.Equal(New String() {}, shown)
         Assert.Same(wizard.TabPage2, wizard.Tab.TabPages(0))
         Return wizard
     End Function
@@ -125,6 +133,42 @@ Public Class ProceduraGuidataTests
     Private Shared Sub RestoreInstrument(saved As Integer())
         InstrumentRegisters(40001, 63, saved.Take(63).ToArray())
         InstrumentRegisters(40064, 63, saved.Skip(63).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Answers the file dialog the wizard opens while the test runs: Mono's dialog window, with the
+    ''' file name typed into its name box and its Save or Open button pressed.
+    ''' </summary>
+    Private Shared Function AnswerFileDialog(fileName As String) As Timer
+        Dim answering As New Timer With {.Interval = 50}
+        AddHandler answering.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    If f.Visible AndAlso f.GetType().Name = "DialogForm" Then
+                        f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                        CType(f.AcceptButton, Button).PerformClick()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        answering.Start()
+        Return answering
+    End Function
+
+    ''' <summary>
+    ''' Runs the test with the program's settings INI (in the user's personal folder) holding the
+    ''' given lines, then puts back the file as it was.
+    ''' </summary>
+    Private Shared Sub WithSettings(wizard As Procedura_guidata, lines As String(), test As Action)
+        Dim existed = IO.File.Exists(wizard.inifile)
+        Dim saved = If(existed, IO.File.ReadAllBytes(wizard.inifile), Nothing)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(wizard.inifile))
+        IO.File.WriteAllLines(wizard.inifile, lines)
+        Try
+            test()
+        Finally
+            If existed Then IO.File.WriteAllBytes(wizard.inifile, saved) Else IO.File.Delete(wizard.inifile)
+        End Try
     End Sub
 
     <Fact>
@@ -302,6 +346,61 @@ Public Class ProceduraGuidataTests
     End Sub
 
     <Fact>
+    Public Sub NewConfigurationLoadsTheShippedDefaults()
+        Dim wizard = OpenNewOfflineConfiguration()
+        Try
+            Assert.Equal(4, wizard.CmbBoxInputType.SelectedIndex)     ' thermocouple K
+            Assert.Equal(400D, wizard.nudFineScala1.Value)
+            Assert.Equal(5, wizard.TrackBar_Filtraggio.Value)
+            Assert.Equal(0, wizard.ComboBox_ModFunz.SelectedIndex)     ' PID, analog output
+            Assert.Equal(2, wizard.ComboBoxTipoUscita1.SelectedIndex)  ' 4-20 mA
+            Assert.Equal(4D, wizard.NumericUpDown_InizioScalaUscita1.Value)
+            Assert.Equal(20D, wizard.NumericUpDown_SetProporzionale.Value)
+            Assert.Equal(30D, wizard.NumericUpDown_SetIntegrale.Value)
+            Assert.Equal(3, wizard.ComboBoxNewBaud.SelectedIndex)      ' 9600 baud
+        Finally
+            wizard.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SavedConfigurationLoadsBackTheEditedValues()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "EasyZDAQPID.Tests.zdaqpid")
+        Dim wizard = OpenNewOfflineConfiguration()
+        Dim shown As New List(Of String)
+        Try
+            wizard.TrackBar_Filtraggio.Value = 9
+            wizard.btnAvanti.PerformClick()
+            wizard.ComboBox_ModFunz.SelectedIndex = 2   ' PID, pulse output
+            wizard.NumericUpDown_SetProporzionale.Value = 35
+            For i = 1 To 4
+                wizard.btnAvanti.PerformClick()
+            Next
+            Assert.Same(wizard.TabPage26, wizard.Tab.TabPages(0))
+            Using answering = AnswerMessages(shown), dialog = AnswerFileDialog(file)
+                wizard.btnSaveCfgFile.PerformClick()
+            End Using
+
+            wizard.TrackBar_Filtraggio.Value = 2
+            wizard.ComboBox_ModFunz.SelectedIndex = 1
+            wizard.NumericUpDown_SetProporzionale.Value = 50
+            wizard.ButtonTornaMenuCfg.PerformClick()
+            wizard.btnModCfg.PerformClick()
+            Using answering = AnswerMessages(shown), dialog = AnswerFileDialog(file)
+                wizard.btnLoadFile.PerformClick()
+            End Using
+            Assert.Equal(New String() {}, shown)
+            Assert.Same(wizard.TabPage29, wizard.Tab.TabPages(0))
+            Assert.Equal(9, wizard.TrackBar_Filtraggio.Value)
+            Assert.Equal(2, wizard.ComboBox_ModFunz.SelectedIndex)
+            Assert.Equal(35D, wizard.NumericUpDown_SetProporzionale.Value)
+        Finally
+            wizard.Dispose()
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AutomaticSearchFindsTheInstrumentAboveAddressOneWithItsFirmware()
         Dim wizard = OpenWizard()
         Dim shown As New List(Of String)
@@ -408,6 +507,7 @@ Public Class ProceduraGuidataTests
         Try
             wizard.btnChangeCfg.PerformClick()
             wizard.nudFineScala1.Value = 600
+            wizard.ComboBox_BurnAttivo.SelectedIndex = 0
             wizard.btnAvanti.PerformClick()
             wizard.NumericUpDown_SetProporzionale.Value = 35
             For i = 1 To 4
@@ -422,6 +522,7 @@ Public Class ProceduraGuidataTests
 
             Assert.Equal(600.0F, wizard.getFloat(InstrumentRegisters(40010, 2), 0))
             Assert.Equal({35}, InstrumentRegisters(40025, 1))
+            Assert.Equal({0}, InstrumentRegisters(40006, 1))    ' 50 Hz rejection, burn-out detection off
             Assert.Equal(saved(2), InstrumentRegisters(40003, 1)(0))
         Finally
             wizard.Dispose()
@@ -481,6 +582,83 @@ Public Class ProceduraGuidataTests
             Assert.Equal(50.0, curves(0).Points(2).Y)
             Assert.Equal(25.0, curves(1).Points(2).Y)
             Assert.Equal(50.0, curves(2).Points(2).Y)
+        Finally
+            wizard.Dispose()
+        End Try
+    End Sub
+    <Fact>
+    Public Sub ChosenLanguageIsWrittenAndUsedAtTheNextStart()
+        Dim wizard = OpenWizard()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            WithSettings(wizard, {"[GENERAL]"},
+                Sub()
+                    Using choosing As New Timer With {.Interval = 50}, answering = AnswerMessages()
+                        AddHandler choosing.Tick,
+                            Sub()
+                                Dim language = Application.OpenForms.OfType(Of frmSelezioneLinguaggio)().FirstOrDefault()
+                                If language Is Nothing OrElse Not language.Visible Then Return
+                                language.ListBoxLingue.SelectedIndex = 1   ' Italiano
+                                language.ButtonOk.PerformClick()
+                            End Sub
+                        choosing.Start()
+                        wizard.ToolStripMenuItem3.PerformClick()
+                    End Using
+                    Assert.Contains("LANGUAGE=it", IO.File.ReadAllLines(wizard.inifile))
+
+                    wizard.Dispose()
+                    wizard = OpenWizard()
+                    Assert.Equal("it-IT", Threading.Thread.CurrentThread.CurrentUICulture.Name)
+                    Assert.Equal("50,00", wizard.NumericUpDown_SetSetpoint.Text)
+                End Sub)
+        Finally
+            wizard.Dispose()
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            Threading.Thread.CurrentThread.CurrentUICulture = culture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckComparesTheFeedsVersionWithTheProgram()
+        Dim wizard = OpenWizard()
+        Dim feed = IO.Path.Combine(IO.Path.GetTempPath(), "EasyZDAQPID.Tests.update.xml")
+        Dim shown As New List(Of String)
+        Try
+            WithSettings(wizard, {"[GENERAL]", "UPDATE=" & feed, "UPDATE-NAME=update"},
+                Sub()
+                    ' The program is version 1.0.0; the feed gives "x" and three digits.
+                    IO.File.WriteAllText(feed, "<update><version>x123</version><url>http://localhost/</url></update>")
+                    Using answering = AnswerMessages(shown, cancel:=True)
+                        wizard.ToolStripMenuItem6.PerformClick()
+                    End Using
+                    IO.File.WriteAllText(feed, "<update><version>x009</version><url>http://localhost/</url></update>")
+                    Using answering = AnswerMessages(shown)
+                        wizard.ToolStripMenuItem6.PerformClick()
+                    End Using
+                End Sub)
+            Assert.Equal({"A new version is available. Do you want to download it?", "The program is up to date."}, shown)
+        Finally
+            wizard.Dispose()
+            IO.File.Delete(feed)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesOnlyWhenConfirmed()
+        Dim wizard = OpenWizard()
+        Dim shown As New List(Of String)
+        Try
+            Using answering = AnswerMessages(shown, cancel:=True)
+                wizard.ToolStripMenuItem2.PerformClick()
+            End Using
+            Assert.False(wizard.IsDisposed)
+            Assert.True(wizard.Visible)
+
+            Using answering = AnswerMessages(shown)
+                wizard.ToolStripMenuItem2.PerformClick()
+            End Using
+            Assert.False(wizard.Visible)
+            Assert.Equal({"Do you want to exit the program?", "Do you want to exit the program?"}, shown)
         Finally
             wizard.Dispose()
         End Try
