@@ -20,24 +20,34 @@ Public Class ProceduraGuidataTests
     End Function
 
     ''' <summary>
-    ''' Answers every message box the wizard opens while the test runs, with OK (or with Cancel where
-    ''' it has one, when cancel is set), and adds its text to shown.
+    ''' Every 50 ms while the test runs, offers each window the wizard has open to answers, which
+    ''' tells whether it answered it; one window is answered a round.
     ''' </summary>
-    Private Shared Function AnswerMessages(Optional shown As List(Of String) = Nothing, Optional cancel As Boolean = False) As Timer
+    Private Shared Function Answer(answers As Func(Of Form, Boolean)) As Timer
         Dim answering As New Timer With {.Interval = 50}
         AddHandler answering.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    Dim message = TryCast(f, frmVisualizzaMessaggio)
-                    If message IsNot Nothing AndAlso message.Visible Then
-                        If shown IsNot Nothing Then shown.Add(message.TextBoxMessaggio.Text)
-                        If cancel AndAlso message.ButtonAnnulla.Visible Then message.ButtonAnnulla.PerformClick() Else message.ButtonOk.PerformClick()
-                        Exit For
-                    End If
+                    If f.Visible AndAlso answers(f) Then Exit For
                 Next
             End Sub
         answering.Start()
         Return answering
+    End Function
+
+    ''' <summary>
+    ''' Answers every message box the wizard opens while the test runs, with OK (or with Cancel where
+    ''' it has one, when cancel is set), and adds its text to shown.
+    ''' </summary>
+    Private Shared Function AnswerMessages(Optional shown As List(Of String) = Nothing, Optional cancel As Boolean = False) As Timer
+        Return Answer(
+            Function(f)
+                Dim message = TryCast(f, frmVisualizzaMessaggio)
+                If message Is Nothing Then Return False
+                If shown IsNot Nothing Then shown.Add(message.TextBoxMessaggio.Text)
+                If cancel AndAlso message.ButtonAnnulla.Visible Then message.ButtonAnnulla.PerformClick() Else message.ButtonOk.PerformClick()
+                Return True
+            End Function)
     End Function
 
     ''' <summary>Welcome page, Next, Work offline, New configuration: the first configuration page.</summary>
@@ -140,19 +150,13 @@ Public Class ProceduraGuidataTests
     ''' file name typed into its name box and its Save or Open button pressed.
     ''' </summary>
     Private Shared Function AnswerFileDialog(fileName As String) As Timer
-        Dim answering As New Timer With {.Interval = 50}
-        AddHandler answering.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    If f.Visible AndAlso f.GetType().Name = "DialogForm" Then
-                        f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                        CType(f.AcceptButton, Button).PerformClick()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        answering.Start()
-        Return answering
+        Return Answer(
+            Function(f)
+                If f.GetType().Name <> "DialogForm" Then Return False
+                f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                CType(f.AcceptButton, Button).PerformClick()
+                Return True
+            End Function)
     End Function
 
     ''' <summary>
@@ -593,15 +597,15 @@ Public Class ProceduraGuidataTests
         Try
             WithSettings(wizard, {"[GENERAL]"},
                 Sub()
-                    Using choosing As New Timer With {.Interval = 50}, answering = AnswerMessages()
-                        AddHandler choosing.Tick,
-                            Sub()
-                                Dim language = Application.OpenForms.OfType(Of frmSelezioneLinguaggio)().FirstOrDefault()
-                                If language Is Nothing OrElse Not language.Visible Then Return
+                    Using choosing = Answer(
+                            Function(f)
+                                Dim language = TryCast(f, frmSelezioneLinguaggio)
+                                If language Is Nothing Then Return False
                                 language.ListBoxLingue.SelectedIndex = 1   ' Italiano
                                 language.ButtonOk.PerformClick()
-                            End Sub
-                        choosing.Start()
+                                Return True
+                            End Function),
+                          answering = AnswerMessages()
                         wizard.ToolStripMenuItem3.PerformClick()
                     End Using
                     Assert.Contains("LANGUAGE=it", IO.File.ReadAllLines(wizard.inifile))
