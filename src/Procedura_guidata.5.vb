@@ -387,6 +387,7 @@ Partial Public Class Procedura_guidata
             If temp < Me.nudFineScala1.Minimum Then Me.nudFineScala1.Minimum = temp
             Me.nudFineScala1.Value = temp
 
+            Me.ComboBox_ModFunz.SelectedIndex = Parametri(13).ValoreLetto
 
             temp = Parametri(11).ValoreLetto
             If temp > Me.NumericUpDown_InizioScalaUscita1.Maximum Then Me.NumericUpDown_InizioScalaUscita1.Maximum = temp
@@ -450,7 +451,6 @@ Partial Public Class Procedura_guidata
             Me.NumericUpDown_SetDerivata.Value = Parametri(21).ValoreLetto
             Me.NumericUpDown_ResetManuale.Value = Parametri(16).ValoreLetto
 
-            Me.ComboBox_ModFunz.SelectedIndex = Parametri(13).ValoreLetto
             Me.ComboBox_AzionePID.SelectedIndex = Parametri(14).ValoreLetto
 
             Me.CheckBoxSlowrateEnable.Checked = Not (Parametri(30).ValoreLetto = 0)

@@ -489,6 +489,8 @@ Public Class ProceduraGuidataTests
             Assert.Equal(1, wizard.ComboBox_ColdJunction.SelectedIndex)
             Assert.Equal(5, wizard.TrackBar_Filtraggio.Value)
             Assert.Equal(2, wizard.ComboBoxTipoUscita1.SelectedIndex)  ' 4-20 mA
+            Assert.Equal(4D, wizard.NumericUpDown_InizioScalaUscita1.Value)
+            Assert.Equal(20D, wizard.NumericUpDown_FineScalaUscita1.Value)
             Assert.Equal(18D, wizard.NumericUpDown_Tosatura1Sup.Value)
             Assert.Equal(3.5D, wizard.NumericUpDown_Fault1.Value)
             Assert.Equal(50D, wizard.NumericUpDown_SetSetpoint.Value)
