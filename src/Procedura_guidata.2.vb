@@ -665,7 +665,7 @@ Partial Public Class Procedura_guidata
                 If checkConnected(porte(i), 2400, Parity.None, 1) Then
                     txtStato.Text = My.Resources.StNonConnesso
 
-                    Return False
+                    Return True
                 End If
 
             Next

@@ -122,11 +122,11 @@ Public Class ProceduraGuidataTests
     ''' Registers of the stand-in controller from first on, written (when values are given) and
     ''' read through a Modbus master of the test's own, while the wizard's port is closed.
     ''' </summary>
-    Private Shared Function InstrumentRegisters(first As Integer, count As Integer, Optional values As Integer() = Nothing) As Integer()
+    Private Shared Function InstrumentRegisters(first As Integer, count As Integer, Optional values As Integer() = Nothing, Optional portName As String = InstrumentPort, Optional address As Integer = InstrumentAddress) As Integer()
         Dim port As New Controlli.clsSeriale
-        port.Serial_Open(InstrumentPort, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 800, IO.Ports.Handshake.None)
+        port.Serial_Open(portName, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 800, IO.Ports.Handshake.None)
         Try
-            Dim master As New Controlli.clsModbus With {.Address = InstrumentAddress, .nRetry = 3, .Timeout = 800}
+            Dim master As New Controlli.clsModbus With {.Address = address, .nRetry = 3, .Timeout = 800}
             master.Modbus_setSerial(port)
             If values IsNot Nothing Then master.Write_Multiple_Register(first - 40001, count, values)
             Return master.Read_Holding_Registers(first - 40001, count)
@@ -552,6 +552,36 @@ Public Class ProceduraGuidataTests
         Finally
             wizard.Dispose()
             RestoreInstrument(saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OfflineSendingReachesAnInstrumentAtAddressOne()
+        ' A second stand-in controller of the test's own, at address 1 on another pty link.
+        Const port As String = "/dev/ttyUSB91"
+        Dim stubs = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ProceduraGuidataTests).Assembly.CodeBase).LocalPath), "../../../../../stubs/Strumento"))
+        Dim controller = Process.Start("socat", "pty,raw,echo=0,link=" & port & " EXEC:""mono " & stubs & "/bin/Debug/net48/Strumento.exe 1 " & stubs & "/registri.txt""")
+        Dim wizard As Procedura_guidata = Nothing
+        Try
+            WaitUntil(Function() IO.File.Exists(port))
+            InstrumentRegisters(40001, 1, portName:=port, address:=1)   ' answers once Mono has started it
+            wizard = OpenWizard()
+            wizard.btnAvanti.PerformClick()
+            wizard.btnOffline.PerformClick()
+            wizard.btnModCfg.PerformClick()
+            Dim shown As New List(Of String)
+            Using answering = AnswerMessages(shown), dialog = AnswerFileDialog(Procedura_guidata.default_ini)
+                wizard.btnLoadFile.PerformClick()
+                Assert.Same(wizard.TabPage29, wizard.Tab.TabPages(0))
+                wizard.btnSendStrum.PerformClick()
+            End Using
+            Assert.Equal({"Configuration sent to the instrument."}, shown)
+            ' The shipped defaults: manual startup 0, gain 20, integral 30.0 s, derivative 0.
+            Assert.Equal({0, 20, 300, 0}, InstrumentRegisters(40024, 4, portName:=port, address:=1))
+        Finally
+            If wizard IsNot Nothing Then wizard.Dispose()
+            Process.Start("kill", controller.Id.ToString()).WaitForExit()   ' SIGTERM, so that socat removes its link
+            controller.WaitForExit()
         End Try
     End Sub
 
