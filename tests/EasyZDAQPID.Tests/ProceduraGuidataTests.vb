@@ -563,8 +563,7 @@ Public Class ProceduraGuidataTests
         Dim controller = Process.Start("socat", "pty,raw,echo=0,link=" & port & " EXEC:""mono " & stubs & "/bin/Debug/net48/Strumento.exe 1 " & stubs & "/registri.txt""")
         Dim wizard As Procedura_guidata = Nothing
         Try
-            WaitUntil(Function() IO.File.Exists(port))
-            InstrumentRegisters(40001, 1, portName:=port, address:=1)   ' answers once Mono has started it
+            WaitUntil(Function() IO.File.Exists(port) AndAlso InstrumentRegisters(40001, 1, portName:=port, address:=1).Length = 1)
             wizard = OpenWizard()
             wizard.btnAvanti.PerformClick()
             wizard.btnOffline.PerformClick()
