@@ -645,6 +645,8 @@ Public Class ProceduraGuidataTests
                     wizard = OpenWizard()
                     Assert.Equal("it-IT", Threading.Thread.CurrentThread.CurrentUICulture.Name)
                     Assert.Equal("50,00", wizard.NumericUpDown_SetSetpoint.Text)
+                    Assert.Equal("Ricerca automatica", wizard.btnRicercaAut.Text)
+                    Assert.Equal("Non collegato", wizard.txtStato.Text)
                 End Sub)
         Finally
             wizard.Dispose()
