@@ -228,6 +228,7 @@ Partial Public Class Procedura_guidata
                 ' to LightBlue to tell the two apart.
                 initLinea(Grafico.curva4, "Digital out", Color.DarkBlue, Grafico.Trend.CheckBox4)
                 Grafico.curva1.Linea.Color = Color.LightBlue
+                Grafico.curva1.Colore = Color.LightBlue
             End If
 
             Grafico.Trend.ZedGraph_Trend.GraphPane.Title.Text = "Graphic trend"

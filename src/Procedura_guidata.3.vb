@@ -50,7 +50,7 @@ Partial Public Class Procedura_guidata
             End If
             'Ora che ho il registro, leggo il valore
             If Parametri(indice).Formato = 4 Then
-                Parametri(indice).ValoreLetto = retValue(0) * 65535 + retValue(1)
+                Parametri(indice).ValoreLetto = retValue(0) * 65536L + retValue(1)
             ElseIf Parametri(indice).Formato = 5 Then
                 Parametri(indice).ValoreLetto = getFloat(retValue, 0)
             Else
@@ -58,7 +58,7 @@ Partial Public Class Procedura_guidata
                 If Parametri(indice).Formato = 3 Then
                     'INT16
                     If retValue(0) > 32767 Then
-                        Parametri(indice).ValoreLetto = -retValue(0)
+                        Parametri(indice).ValoreLetto = retValue(0) - 65536
                     Else
                         Parametri(indice).ValoreLetto = retValue(0)
                     End If
@@ -132,7 +132,7 @@ Partial Public Class Procedura_guidata
             'Ora modifico il parametro e lo scrivo
             If Parametri(indice).Formato = 4 Then
                 'LONG
-                MyLongRegister = CInt((valore * (-65536)) / 256)
+                MyLongRegister = CInt(valore \ 65536)
                 retValue(0) = MyLongRegister
                 MyShortRegister = CInt(valore And 65535)
                 retValue(1) = MyShortRegister

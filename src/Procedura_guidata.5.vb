@@ -199,7 +199,10 @@ Partial Public Class Procedura_guidata
                 Me.Parametri(3).ValoreSet = 16
             End If
 
-            writeDevice(pBar1)
+            If Not writeDevice(pBar1) Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
 
             ' --- Regola fw
             If retParametro(1, False) Then
@@ -348,7 +351,10 @@ Partial Public Class Procedura_guidata
             Me.Modbus.nRetry = 3
             Me.Modbus.Timeout = Timeout
             ' --- Lettura ---
-            readDevice(False, pBarTemp)
+            If Not readDevice(False, pBarTemp) Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
 
             ' A value with both bits set takes index 0, because bit 1 is tested first.
             If Parametri(3).ValoreLetto And &H1 Then

@@ -156,7 +156,10 @@ Partial Public Class Procedura_guidata
             ' the fast-read branch below.
             If InizializzazioneTestCfg = True Then
                 ' Dopo aver inviato/settato gli ultimi dati settati, rileggi tutti i parametri dal device
-                readDevice(False, pBarReading)
+                If readDevice(False, pBarReading) = False Then
+                    ErroreCom_TestCfg()
+                    Exit Sub
+                End If
                 ' Tipo uscita VIENE DOPO POTENZIALI RIGENERAZIONI DA READDEVICE
 
                 If Parametri(3).ValoreLetto = 0 Then
@@ -220,6 +223,7 @@ Partial Public Class Procedura_guidata
             Else
                 If readTestCfgDevice(pBarReading) = False Then
                     ErroreCom_TestCfg()
+                    Exit Sub
                 End If
                 If retStatoAutomatico() = True Then
                     ' NumericUpDown throws on values outside its range, so the read percentage is

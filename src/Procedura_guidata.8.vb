@@ -363,11 +363,13 @@ Partial Public Class Procedura_guidata
     'gestione IO Binario
     '---------------------------------------------------------------------------------------
     Private Sub cmbMBon_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMBon.SelectedIndexChanged
-        ' Index 0 caps the address at 63, fixes parity to index 0 and delay to 0, and uses the
-        ' dip-switch baud list. Lowering the Value first keeps it within the new Maximum.
+        ' Index 0 caps the address, and the clone address, at 63, fixes parity to index 0 and
+        ' delay to 0, and uses the dip-switch baud list. Lowering the Value first keeps it within
+        ' the new Maximum.
         If cmbMBon.SelectedIndex = 0 Then
             If NumericUpDownModbusNewAddr.Value > 63 Then NumericUpDownModbusNewAddr.Value = 63
             NumericUpDownModbusNewAddr.Maximum = 63
+            NumericUpDown_AddressClone.Maximum = 63
             ComboBoxNewParity.SelectedIndex = 0
             ComboBoxNewParity.Enabled = False
             NumericUpDownDelay.Value = 0
@@ -376,6 +378,7 @@ Partial Public Class Procedura_guidata
             ComboBoxNewBaudDip.Visible = True
         Else
             NumericUpDownModbusNewAddr.Maximum = 255
+            NumericUpDown_AddressClone.Maximum = 252
             ComboBoxNewParity.Enabled = True
             NumericUpDownDelay.Enabled = True
             ComboBoxNewBaud.Visible = True
@@ -466,8 +469,7 @@ Partial Public Class Procedura_guidata
                 Exit Sub
             End If
         End If
-        ' When cmbMBon is at index 0 this field's Maximum is 63, so a clone address above 63 makes
-        ' this assignment throw.
+        ' When cmbMBon is at index 0 both this field and the clone address stop at 63.
         NumericUpDownModbusNewAddr.Value = NumericUpDown_AddressClone.Value
         ProgressBar_SendClone.Visible = True
         ret = sendModbus(ProgressBar_SendClone, True)

@@ -216,5 +216,5 @@ Partial Public Class Procedura_guidata
     ''' window. Called from a thread other than the UI thread, it looks at that thread's queue, not
     ''' at this form. The declaration is Public, so other classes can reach it through this form.
     ''' </summary>
-    Public Declare Function GetActiveWindow Lib "user32.dll" () As Long
+    Public Declare Function GetActiveWindow Lib "user32.dll" () As IntPtr
 End Class

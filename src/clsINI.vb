@@ -74,8 +74,8 @@ Public Class clsINI
                 End If
                 ' Names are compared exactly as written after trimming. A header with no "]" makes
                 ' getSezione throw, and the Catch then returns DefaultValue.
-                If Curline.StartsWith("[") AndAlso getSezione(Curline) = SectionName Then
-                    Trovato = True
+                If Curline.StartsWith("[") Then
+                    Trovato = (getSezione(Curline) = SectionName)
                 ElseIf (Trovato = True) AndAlso (Curline.IndexOf("=") <> -1) AndAlso getKey(Curline) = KeyName Then
                     ' Text after ";" has already been cut off, so a value containing ";" comes
                     ' back truncated.

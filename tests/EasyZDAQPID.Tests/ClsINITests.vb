@@ -26,6 +26,7 @@ Public Class ClsINITests
         Assert.Equal("it", clsINI.INI_LEGGI(ini, "GENERAL", "LANGUAGE", "en"))
         Assert.Equal("en", clsINI.INI_LEGGI(ini, "HELP-en", "LANGUAGE", "x"))
         Assert.Equal("none", clsINI.INI_LEGGI(ini, "GENERAL", "UPDATE", "none"))
+        Assert.Equal("none", clsINI.INI_LEGGI(ini, "GENERAL", "3", "none"))     ' only in the next section
         Assert.Equal("none", clsINI.INI_LEGGI(ini, "MISSING", "LANGUAGE", "none"))
         Assert.Equal("none", clsINI.INI_LEGGI(Path.Combine(cartella, "missing.ini"), "GENERAL", "LANGUAGE", "none"))
     End Sub

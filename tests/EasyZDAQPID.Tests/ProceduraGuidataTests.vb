@@ -80,11 +80,11 @@ Public Class ProceduraGuidataTests
     End Sub
 
     ''' <summary>Next, Manual connection, the stand-in's port at 9600 baud without parity, the address, Next.</summary>
-    Private Shared Sub ConnectManually(wizard As Procedura_guidata, address As Integer, Optional shown As List(Of String) = Nothing)
+    Private Shared Sub ConnectManually(wizard As Procedura_guidata, address As Integer, Optional shown As List(Of String) = Nothing, Optional port As String = InstrumentPort)
         wizard.btnAvanti.PerformClick()
         wizard.btnRicercaMan.PerformClick()
         Assert.Same(wizard.TabPage6, wizard.Tab.TabPages(0))
-        wizard.cmbModbusCom.SelectedItem = InstrumentPort
+        wizard.cmbModbusCom.SelectedItem = port
         wizard.cmbModbusBaud.SelectedIndex = 3
         wizard.numModbusAddr.Value = address
         Using answering = AnswerMessages(shown)
@@ -143,6 +143,20 @@ Public Class ProceduraGuidataTests
     Private Shared Sub RestoreInstrument(saved As Integer())
         InstrumentRegisters(40001, 63, saved.Take(63).ToArray())
         InstrumentRegisters(40064, 63, saved.Skip(63).ToArray())
+    End Sub
+
+    ''' <summary>A second stand-in controller of the test's own, on another pty link, once it answers.</summary>
+    Private Shared Function StartController(port As String, address As Integer) As Process
+        Dim stubs = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ProceduraGuidataTests).Assembly.CodeBase).LocalPath), "../../../../../stubs/Strumento"))
+        Dim controller = Process.Start("socat", "pty,raw,echo=0,link=" & port & " EXEC:""mono " & stubs & "/bin/Debug/net48/Strumento.exe " & address & " " & stubs & "/registri.txt""")
+        WaitUntil(Function() IO.File.Exists(port) AndAlso InstrumentRegisters(40001, 1, portName:=port, address:=address).Length = 1)
+        Return controller
+    End Function
+
+    Private Shared Sub StopController(controller As Process)
+        If controller.HasExited Then Return
+        Process.Start("kill", controller.Id.ToString()).WaitForExit()   ' SIGTERM, so that socat removes its link
+        controller.WaitForExit()
     End Sub
 
     ''' <summary>
@@ -507,6 +521,39 @@ Public Class ProceduraGuidataTests
     End Sub
 
     <Fact>
+    Public Sub ReadingThatStopsPartwayIsReportedAsAnError()
+        Const port As String = "/dev/ttyUSB91"
+        Dim controller = StartController(port, 1)
+        Dim wizard = OpenWizard()
+        Try
+            ConnectManually(wizard, 1, port:=port)
+            wizard.btnModCfg.PerformClick()
+            Using answering = AnswerMessages()
+                wizard.btnLoadStrum.PerformClick()
+            End Using
+            wizard.btnIndietro.PerformClick()
+            ' Read again; the controller goes away once some of the parameters are read.
+            Dim unplug As New Threading.Thread(Sub()
+                                                   While wizard.pBar2.Value < 30
+                                                       Threading.Thread.Sleep(1)
+                                                   End While
+                                                   StopController(controller)
+                                               End Sub)
+            unplug.Start()
+            Dim shown As New List(Of String)
+            Using answering = AnswerMessages(shown)
+                wizard.btnLoadStrum.PerformClick()
+            End Using
+            unplug.Join()
+            Assert.Equal({"Error while reading from the instrument."}, shown)
+            Assert.Same(wizard.TabPage30, wizard.Tab.TabPages(0))
+        Finally
+            wizard.Dispose()
+            StopController(controller)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SendingPutsTheEditedValuesIntoTheInstrument()
         Dim saved = SaveInstrument()
         Dim wizard = OpenConfigurationFromTheInstrument()
@@ -549,6 +596,14 @@ Public Class ProceduraGuidataTests
             End Using
             ' The address is the high byte of 40033; the low byte keeps the parity.
             Assert.Equal({7 * 256 + (saved(32) And 255)}, InstrumentRegisters(40033, 1))
+
+            ' With the address on the DIP switches, a typed 100 stops at 63.
+            wizard.cmbMBon.SelectedIndex = 0
+            wizard.NumericUpDown_AddressClone.Text = "100"
+            Using answering = AnswerMessages()
+                wizard.Button_InviaClone.PerformClick()
+            End Using
+            Assert.Equal(63, InstrumentRegisters(40033, 1)(0) >> 8)
         Finally
             wizard.Dispose()
             RestoreInstrument(saved)
@@ -557,13 +612,10 @@ Public Class ProceduraGuidataTests
 
     <Fact>
     Public Sub OfflineSendingReachesAnInstrumentAtAddressOne()
-        ' A second stand-in controller of the test's own, at address 1 on another pty link.
         Const port As String = "/dev/ttyUSB91"
-        Dim stubs = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ProceduraGuidataTests).Assembly.CodeBase).LocalPath), "../../../../../stubs/Strumento"))
-        Dim controller = Process.Start("socat", "pty,raw,echo=0,link=" & port & " EXEC:""mono " & stubs & "/bin/Debug/net48/Strumento.exe 1 " & stubs & "/registri.txt""")
+        Dim controller = StartController(port, 1)
         Dim wizard As Procedura_guidata = Nothing
         Try
-            WaitUntil(Function() IO.File.Exists(port) AndAlso InstrumentRegisters(40001, 1, portName:=port, address:=1).Length = 1)
             wizard = OpenWizard()
             wizard.btnAvanti.PerformClick()
             wizard.btnOffline.PerformClick()
@@ -579,8 +631,7 @@ Public Class ProceduraGuidataTests
             Assert.Equal({0, 20, 300, 0}, InstrumentRegisters(40024, 4, portName:=port, address:=1))
         Finally
             If wizard IsNot Nothing Then wizard.Dispose()
-            Process.Start("kill", controller.Id.ToString()).WaitForExit()   ' SIGTERM, so that socat removes its link
-            controller.WaitForExit()
+            StopController(controller)
         End Try
     End Sub
 
