@@ -93,9 +93,9 @@ Public Class ProceduraGuidataTests
     End Sub
 
     ''' <summary>Connected to the stand-in, Modify configuration, Load from the instrument: page 9.</summary>
-    Private Shared Function OpenConfigurationFromTheInstrument() As Procedura_guidata
+    Private Shared Function OpenConfigurationFromTheInstrument(Optional port As String = InstrumentPort, Optional address As Integer = InstrumentAddress) As Procedura_guidata
         Dim wizard = OpenWizard()
-        ConnectManually(wizard, InstrumentAddress)
+        ConnectManually(wizard, address, port:=port)
         wizard.btnModCfg.PerformClick()
         Using answering = AnswerMessages()
             wizard.btnLoadStrum.PerformClick()
@@ -524,13 +524,9 @@ Public Class ProceduraGuidataTests
     Public Sub ReadingThatStopsPartwayIsReportedAsAnError()
         Const port As String = "/dev/ttyUSB91"
         Dim controller = StartController(port, 1)
-        Dim wizard = OpenWizard()
+        Dim wizard As Procedura_guidata = Nothing
         Try
-            ConnectManually(wizard, 1, port:=port)
-            wizard.btnModCfg.PerformClick()
-            Using answering = AnswerMessages()
-                wizard.btnLoadStrum.PerformClick()
-            End Using
+            wizard = OpenConfigurationFromTheInstrument(port, 1)
             wizard.btnIndietro.PerformClick()
             ' Read again; the controller goes away once some of the parameters are read.
             Dim unplug As New Threading.Thread(Sub()
@@ -548,7 +544,7 @@ Public Class ProceduraGuidataTests
             Assert.Equal({"Error while reading from the instrument."}, shown)
             Assert.Same(wizard.TabPage30, wizard.Tab.TabPages(0))
         Finally
-            wizard.Dispose()
+            If wizard IsNot Nothing Then wizard.Dispose()
             StopController(controller)
         End Try
     End Sub
