@@ -1,44 +1,6 @@
 Partial Class Procedura_guidata
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Label264 As System.Windows.Forms.Label
-    Friend WithEvents cmbModbusParity As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbModbusBaud As System.Windows.Forms.ComboBox
-    Friend WithEvents numModbusAddr As System.Windows.Forms.NumericUpDown
-    Friend WithEvents cmbModbusCom As System.Windows.Forms.ComboBox
-    Friend WithEvents Label265 As System.Windows.Forms.Label
-    Friend WithEvents Timer_TestConfigurazione As System.Windows.Forms.Timer
-    Friend WithEvents DratefenGroupBox2 As Global.EasyZDAQPID.DratefenGroupBox
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents Label95 As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDown_SetIntegrale As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label111 As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDownDurataMinimoON As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label269 As System.Windows.Forms.Label
-    Friend WithEvents Label268 As System.Windows.Forms.Label
-    Friend WithEvents Label266 As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDownDurataMinimoOFF As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label267 As System.Windows.Forms.Label
-    Friend WithEvents ButtonGrafico As System.Windows.Forms.Button
-    Friend WithEvents Label270 As System.Windows.Forms.Label
-    Friend WithEvents LabelInizioScalaIngressoPID As System.Windows.Forms.Label
-    Friend WithEvents LabelFineScalaIngressoPID As System.Windows.Forms.Label
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Label271 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox_REIEZIONE_REALE As System.Windows.Forms.ComboBox
-    Friend WithEvents LabelReiezione As System.Windows.Forms.Label
-    Friend WithEvents Label56 As System.Windows.Forms.Label
-    Friend WithEvents DratefenDipswitch1 As Global.EasyZDAQPID.DratefenDipswitch
-    Friend WithEvents DratefenDipswitch2 As Global.EasyZDAQPID.DratefenDipswitch
-    Friend WithEvents DratefenDipswitchCom As Global.EasyZDAQPID.DratefenDipswitch
-    Friend WithEvents ComboBoxNewBaudDip As System.Windows.Forms.ComboBox
-    Friend WithEvents Label74 As System.Windows.Forms.Label
-
     Public Enum Par As Integer
         machine_id = 0
         fw_rel = 1

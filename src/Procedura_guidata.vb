@@ -1,3 +1,5 @@
+Option Explicit On
+Option Infer Off
 Imports Controlli
 Imports System.IO.Ports
 Imports System.Threading
@@ -66,6 +68,8 @@ Partial Public Class Procedura_guidata
     Private Grafico As tipo_grafico
 
     Private components As System.ComponentModel.IContainer
+
+#Region " Controlli form"
 
     Friend WithEvents Label_UnitaMisuraUscita1_2 As System.Windows.Forms.Label
     Friend WithEvents LabelFineScalaIngresso As System.Windows.Forms.Label
@@ -209,6 +213,8 @@ Partial Public Class Procedura_guidata
     Friend WithEvents Label224 As System.Windows.Forms.Label
     Friend WithEvents ProgressBar2 As System.Windows.Forms.ProgressBar
     Friend WithEvents Label225 As System.Windows.Forms.Label
+
+#End Region
 
     ''' <summary>
     ''' Win32 GetActiveWindow takes no arguments. It returns the handle of the active window
