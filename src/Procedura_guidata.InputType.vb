@@ -466,12 +466,12 @@ Partial Public Class Procedura_guidata
         Label_InizioScalaIngresso.Text = UnitaMisura_Ingresso
         Label_FineScalaIngresso.Text = UnitaMisura_Ingresso
 
-        ' Parametri(9) and (10) are reloaded from the scale controls only when the type actually
+        ' Parametri(Par.input_start_scale) and (Par.input_stop_scale) are reloaded from the scale controls only when the type actually
         ' changes. Calling again with the same code keeps whatever set values they already hold.
         ' CSng narrows the Decimal control value to Single.
         If (type_inp <> Last_type_inp) Then
-            Parametri(9).ValoreSet = CSng(nudInizioScala1.Value)
-            Parametri(10).ValoreSet = CSng(nudFineScala1.Value)
+            Parametri(Par.input_start_scale).ValoreSet = CSng(nudInizioScala1.Value)
+            Parametri(Par.input_stop_scale).ValoreSet = CSng(nudFineScala1.Value)
         End If
         ' This must stay after the comparison. Updating it first would make the check above always
         ' false, and the parameters would never be reloaded.

@@ -63,7 +63,7 @@ Partial Public Class Procedura_guidata
             If ScriviNuovoSetpoint = True Then
                 ' A pending write's flag is cleared only after setParametro succeeds. A failed
                 ' write reports the error and leaves its own flag and every later flag still set.
-                If setParametro(27, NumericUpDown_Setpoint.Value) = False Then
+                If setParametro(Par.setpoint_pid, NumericUpDown_Setpoint.Value) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -73,7 +73,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If ScriviNuovoProporzionale = True Then
-                If setParametro(15, NumericUpDown_Proporzionale.Value) = False Then
+                If setParametro(Par.proporzionale, NumericUpDown_Proporzionale.Value) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -83,7 +83,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If ScriviNuovoIntegrale = True Then
-                If setParametro(20, NumericUpDown_Integrale.Value) = False Then
+                If setParametro(Par.integrale, NumericUpDown_Integrale.Value) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -93,7 +93,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If ScriviNuovoDerivata = True Then
-                If setParametro(21, NumericUpDown_Derivata.Value) = False Then
+                If setParametro(Par.derivata, NumericUpDown_Derivata.Value) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -103,7 +103,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If ScriviNuovoModalitaPid = True Then
-                If setParametro(13, ComboBox_ModFunz.SelectedIndex) = False Then
+                If setParametro(Par.ModalitaFunzionamento, ComboBox_ModFunz.SelectedIndex) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -112,7 +112,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If ScriviNuovoSetManuale = True Then
-                If setParametro(62, NumericUpDown_Manuale.Value) = False Then
+                If setParametro(Par.valore_manuale, NumericUpDown_Manuale.Value) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -121,7 +121,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If ScriviNuovoAzionePid = True Then
-                If setParametro(14, ComboBox_AzionePID.SelectedIndex) = False Then
+                If setParametro(Par.AzionePID, ComboBox_AzionePID.SelectedIndex) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -130,7 +130,7 @@ Partial Public Class Procedura_guidata
             End If
 
             If ScriviNuovoSlowrate = True Then
-                If setParametro(29, NumericUpDownSlowrateTestCfg.Value) = False Then
+                If setParametro(Par.slowrate, NumericUpDownSlowrateTestCfg.Value) = False Then
                     ErroreCom_TestCfg()
                     Exit Sub
                 Else
@@ -140,12 +140,12 @@ Partial Public Class Procedura_guidata
 
             If ScriviNuovoAbilitazioneSlowrate = True Then
                 If CheckBoxAbilitazioneSlowrateTestCfg.Checked = True Then
-                    If setParametro(30, 1) = False Then
+                    If setParametro(Par.abilitazione_slowrate, 1) = False Then
                         ErroreCom_TestCfg()
                         Exit Sub
                     End If
                 Else
-                    If setParametro(30, 0) = False Then
+                    If setParametro(Par.abilitazione_slowrate, 0) = False Then
                         ErroreCom_TestCfg()
                         Exit Sub
                     End If
@@ -162,39 +162,39 @@ Partial Public Class Procedura_guidata
                 End If
                 ' Tipo uscita VIENE DOPO POTENZIALI RIGENERAZIONI DA READDEVICE
 
-                If Parametri(3).ValoreLetto = 0 Then
+                If Parametri(Par.outputs_type).ValoreLetto = 0 Then
                     ' A read code of 0 becomes set code 1, and 1 becomes 0. Any other code becomes
                     ' 2. ImpostaTipoUscita then uses ValoreSet.
-                    Parametri(3).ValoreSet = 1
-                ElseIf Parametri(3).ValoreLetto = 1 Then
-                    Parametri(3).ValoreSet = 0
+                    Parametri(Par.outputs_type).ValoreSet = 1
+                ElseIf Parametri(Par.outputs_type).ValoreLetto = 1 Then
+                    Parametri(Par.outputs_type).ValoreSet = 0
                 Else
-                    Parametri(3).ValoreSet = 2
+                    Parametri(Par.outputs_type).ValoreSet = 2
                 End If
                 ImpostaTipoUscita()
 
                 ' TIPO USCITA DELLE VARIABILI VIENE DOPO POTENZIALI INSERIMENTI DA READDEVICE
-                SetpointPidTestCfg = Parametri(27).ValoreLetto
+                SetpointPidTestCfg = Parametri(Par.setpoint_pid).ValoreLetto
                 ' Tipo ingresso DEVE ESSERE DOPO LA TIPO USCITA, PERCHE' CARICA LE UNITA' DI MISURA DEL FONDO SCALA DI USCITA
-                ImpostaTipoIngresso(CInt(Parametri(2).ValoreLetto))
+                ImpostaTipoIngresso(CInt(Parametri(Par.type_inp).ValoreLetto))
                 ' Modalita funzionamento
                 ImpostaModalitaFunzionamento()
                 ' Abilita bottone per la gestione del grafico
                 ButtonGrafico.Enabled = True
 
                 ' Parametri PID
-                ComboBox_TestCFG_AzionePID.SelectedIndex = CInt(Parametri(14).ValoreLetto)
-                PWMMaxTestCfg = CInt(Parametri(60).ValoreLetto)
-                PWMMinTestCfg = CInt(Parametri(59).ValoreLetto)
+                ComboBox_TestCFG_AzionePID.SelectedIndex = CInt(Parametri(Par.AzionePID).ValoreLetto)
+                PWMMaxTestCfg = CInt(Parametri(Par.pwmMax).ValoreLetto)
+                PWMMinTestCfg = CInt(Parametri(Par.pwmMin).ValoreLetto)
 
                 ' Assigning a read value outside a control's Minimum..Maximum throws. The Catch at
                 ' the end then handles it like a communication error.
-                NumericUpDown_Proporzionale.Value = Parametri(15).ValoreLetto
-                NumericUpDown_Integrale.Value = Parametri(20).ValoreLetto
-                NumericUpDown_Derivata.Value = Parametri(21).ValoreLetto
-                NumericUpDown_Setpoint.Value = Parametri(27).ValoreLetto
-                NumericUpDownSlowrateTestCfg.Value = Parametri(29).ValoreLetto
-                CheckBoxAbilitazioneSlowrateTestCfg.Checked = CBool(Parametri(30).ValoreLetto)
+                NumericUpDown_Proporzionale.Value = Parametri(Par.proporzionale).ValoreLetto
+                NumericUpDown_Integrale.Value = Parametri(Par.integrale).ValoreLetto
+                NumericUpDown_Derivata.Value = Parametri(Par.derivata).ValoreLetto
+                NumericUpDown_Setpoint.Value = Parametri(Par.setpoint_pid).ValoreLetto
+                NumericUpDownSlowrateTestCfg.Value = Parametri(Par.slowrate).ValoreLetto
+                CheckBoxAbilitazioneSlowrateTestCfg.Checked = CBool(Parametri(Par.abilitazione_slowrate).ValoreLetto)
 
                 ' Usata piu' volte nel programma quindi messa all'inizio.
                 If retStatoDigitalOut() = True Then
@@ -210,10 +210,10 @@ Partial Public Class Procedura_guidata
                 End If
 
                 ' Imposta fondo scala ingresso/uscita
-                TextBoxInizioFondoScalaIngresso.Text = Parametri(9).ValoreLetto.ToString("0.00") + " " + UnitaMisura_Ingresso + " - " + Parametri(10).ValoreLetto.ToString("0.00") + " " + UnitaMisura_Ingresso
+                TextBoxInizioFondoScalaIngresso.Text = Parametri(Par.input_start_scale).ValoreLetto.ToString("0.00") + " " + UnitaMisura_Ingresso + " - " + Parametri(Par.input_stop_scale).ValoreLetto.ToString("0.00") + " " + UnitaMisura_Ingresso
                 ' Example: scale 4 and 20 with unit mA shows "4.00 mA - 20.00 mA". ToString uses
                 ' the thread culture set in New, so a culture with a comma separator shows "4,00".
-                TextBoxInizioFondoScalaUscita1.Text = Parametri(11).ValoreLetto.ToString("0.00") + " " + StringaUscitaTestCfg + " - " + Parametri(12).ValoreLetto.ToString("0.00") + " " + StringaUscitaTestCfg
+                TextBoxInizioFondoScalaUscita1.Text = Parametri(Par.output1_start_scale).ValoreLetto.ToString("0.00") + " " + StringaUscitaTestCfg + " - " + Parametri(Par.output1_stop_scale).ValoreLetto.ToString("0.00") + " " + StringaUscitaTestCfg
 
                 ' Autosize grafico trend
                 If TrendGraficoAttivo() = True Then
@@ -228,17 +228,17 @@ Partial Public Class Procedura_guidata
                 If retStatoAutomatico() = True Then
                     ' NumericUpDown throws on values outside its range, so the read percentage is
                     ' clamped to 0..100 before it is shown.
-                    If Parametri(67).ValoreLetto > 100 Then
+                    If Parametri(Par.percentuale_out).ValoreLetto > 100 Then
                         NumericUpDown_Manuale.Value = 100
-                    ElseIf Parametri(67).ValoreLetto < 0 Then
+                    ElseIf Parametri(Par.percentuale_out).ValoreLetto < 0 Then
                         NumericUpDown_Manuale.Value = 0
                     Else
-                        NumericUpDown_Manuale.Value = Parametri(67).ValoreLetto
+                        NumericUpDown_Manuale.Value = Parametri(Par.percentuale_out).ValoreLetto
                     End If
                 End If
                 ' Parametri variabili nel tempo
                 If retStatoDigitalOut() = True Then
-                    ValoreFondoScalaUscitaAttualeConv = Parametri(45).ValoreLetto
+                    ValoreFondoScalaUscitaAttualeConv = Parametri(Par.pwm1_val).ValoreLetto
                     ' With digital output the reading is shown as on or off. Only an exact match
                     ' with PWMMaxTestCfg counts as 100, and anything else counts as 0. Example:
                     ' with a max of 1000, a reading of 999 plots 0.
@@ -250,7 +250,7 @@ Partial Public Class Procedura_guidata
                 End If
 
                 ' Example: readings 23.46 and 12.34 give "23.5 <unit> (12.3%)".
-                tbMisuraScalata1.Text = Parametri(63).ValoreLetto.ToString("0.0") + " " + UnitaMisura_Ingresso + " (" + Parametri(64).ValoreLetto.ToString("0.0") + "%)"
+                tbMisuraScalata1.Text = Parametri(Par.process_value).ValoreLetto.ToString("0.0") + " " + UnitaMisura_Ingresso + " (" + Parametri(Par.percentuale_ingresso).ValoreLetto.ToString("0.0") + "%)"
                 If retStatoDigitalOut() = True Then
                     If ValoreFondoScalaUscitaAttualeConv = 100 Then
                         StringaUscitaTestCfg = My.Resources.MassimoValore & " "
@@ -260,14 +260,14 @@ Partial Public Class Procedura_guidata
                 Else
                     ' Analog output shows the value with V or mA, followed by the percentage, in
                     ' the form "7.5 V (75.0%)".
-                    StringaUscitaTestCfg = Parametri(68).ValoreLetto.ToString("0.0") & " "
+                    StringaUscitaTestCfg = Parametri(Par.out_val).ValoreLetto.ToString("0.0") & " "
                     If retStatoOutTensione() = True Then
                         StringaUscitaTestCfg = StringaUscitaTestCfg & "V "
                     Else
                         StringaUscitaTestCfg = StringaUscitaTestCfg & "mA "
                     End If
                 End If
-                StringaUscitaTestCfg = StringaUscitaTestCfg & "(" & Parametri(67).ValoreLetto.ToString("0.0") & "%)"
+                StringaUscitaTestCfg = StringaUscitaTestCfg & "(" & Parametri(Par.percentuale_out).ValoreLetto.ToString("0.0") & "%)"
                 tbValoreUscita1.Text = StringaUscitaTestCfg
                 ' Aggiorna grafico
                 If TrendGraficoAttivo() = True Then
@@ -282,8 +282,8 @@ Partial Public Class Procedura_guidata
                         Grafico.DataIniziale = Now()
                         Grafico.TempoPassato = 0
                     End If
-                    AggiungiCampionamentoLinea(Grafico.curva1, CSng(Parametri(67).ValoreLetto))
-                    AggiungiCampionamentoLinea(Grafico.curva2, CSng(Parametri(64).ValoreLetto))
+                    AggiungiCampionamentoLinea(Grafico.curva1, CSng(Parametri(Par.percentuale_out).ValoreLetto))
+                    AggiungiCampionamentoLinea(Grafico.curva2, CSng(Parametri(Par.percentuale_ingresso).ValoreLetto))
                     AggiungiCampionamentoLinea(Grafico.curva3, CSng(SetpointPidTestCfg))
                     ' Curve 4 gets samples only while the output is digital, since
                     ' ValoreFondoScalaUscitaAttualeConv is set only in that case.
@@ -300,31 +300,31 @@ Partial Public Class Procedura_guidata
                 ' Aggiornamento campi tosatura
                 Grafico.NumeroCampionamento = Grafico.NumeroCampionamento + 1
                 ' errori
-                If CLng(Parametri(36).ValoreLetto) And &H1 Then
+                If CLng(Parametri(Par.stato).ValoreLetto) And &H1 Then
                     PictureBoxErroreEeeprom.BackgroundImage = My.Resources.led_acceso
                 Else
                     PictureBoxErroreEeeprom.BackgroundImage = My.Resources.led_spento
                 End If
 
-                If CLng(Parametri(36).ValoreLetto) And &H2 Then
+                If CLng(Parametri(Par.stato).ValoreLetto) And &H2 Then
                     PictureBoxErroreNTC.BackgroundImage = My.Resources.led_acceso
                 Else
                     PictureBoxErroreNTC.BackgroundImage = My.Resources.led_spento
                 End If
 
-                If CLng(Parametri(36).ValoreLetto) And &H4 Then
+                If CLng(Parametri(Par.stato).ValoreLetto) And &H4 Then
                     PictureBoxErroreBurn.BackgroundImage = My.Resources.led_acceso
                 Else
                     PictureBoxErroreBurn.BackgroundImage = My.Resources.led_spento
                 End If
 
-                If CLng(Parametri(36).ValoreLetto) And &H18 Then
+                If CLng(Parametri(Par.stato).ValoreLetto) And &H18 Then
                     picLedErroreOverflow.BackgroundImage = My.Resources.led_acceso
                 Else
                     picLedErroreOverflow.BackgroundImage = My.Resources.led_spento
                 End If
 
-                If (CLng(Parametri(36).ValoreLetto) And &H20) Then
+                If (CLng(Parametri(Par.stato).ValoreLetto) And &H20) Then
                     PictureBoxErroreSensore.BackgroundImage = My.Resources.led_acceso
                 Else
                     PictureBoxErroreSensore.BackgroundImage = My.Resources.led_spento
@@ -651,67 +651,67 @@ Partial Public Class Procedura_guidata
         End If
 
         ' The Select uses ValoreSet of parameter 2, not ValoreLetto.
-        Select Case Parametri(2).ValoreSet
+        Select Case Parametri(Par.type_inp).ValoreSet
             Case 0, 1, 2
                 ' ntc
             Case 3 To 10
                 ' TC
-                If retParametro(47, True) = False Then
+                If retParametro(Par.tc_mv_nc, True) = False Then
                     ' A failed read returns False before the flag is cleared and the slow timer
                     ' restarted, so the next call tries the reads again.
                     Return False
                 Else
-                    tbMisuraScalata2.Text = Parametri(47).ValoreLetto.ToString(stringa_misura) + " mV"
+                    tbMisuraScalata2.Text = Parametri(Par.tc_mv_nc).ValoreLetto.ToString(stringa_misura) + " mV"
                 End If
-                If retParametro(48, True) = False Then
+                If retParametro(Par.tc_mv_c, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata3.Text = Parametri(48).ValoreLetto.ToString(stringa_misura) + " mV"
+                    tbMisuraScalata3.Text = Parametri(Par.tc_mv_c).ValoreLetto.ToString(stringa_misura) + " mV"
                 End If
 
-                If retParametro(46, True) = False Then
+                If retParametro(Par.cj_mv, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata4.Text = Parametri(46).ValoreLetto.ToString(stringa_misura) + " mV"
+                    tbMisuraScalata4.Text = Parametri(Par.cj_mv).ValoreLetto.ToString(stringa_misura) + " mV"
                 End If
             Case 11, 14, 17, 20
                 ' Pt100 2 fili
-                If retParametro(50, True) = False Then
+                If retParametro(Par.rx_rtd, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata2.Text = Parametri(50).ValoreLetto.ToString(stringa_misura) + " ohm"
+                    tbMisuraScalata2.Text = Parametri(Par.rx_rtd).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
             Case 12, 15, 18, 21
                 ' Pt100 3 fili
-                If retParametro(50, True) = False Then
+                If retParametro(Par.rx_rtd, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata2.Text = Parametri(50).ValoreLetto.ToString(stringa_misura) + " ohm"
+                    tbMisuraScalata2.Text = Parametri(Par.rx_rtd).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
 
-                If retParametro(54, True) = False Then
+                If retParametro(Par.rx_filo1, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata3.Text = Parametri(54).ValoreLetto.ToString(stringa_misura) + " ohm"
+                    tbMisuraScalata3.Text = Parametri(Par.rx_filo1).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
             Case 13, 16, 19, 22
                 ' Pt100 4 fili
-                If retParametro(50, True) = False Then
+                If retParametro(Par.rx_rtd, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata2.Text = Parametri(50).ValoreLetto.ToString(stringa_misura) + " ohm"
+                    tbMisuraScalata2.Text = Parametri(Par.rx_rtd).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
 
-                If retParametro(54, True) = False Then
+                If retParametro(Par.rx_filo1, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata3.Text = Parametri(54).ValoreLetto.ToString(stringa_misura) + " ohm"
+                    tbMisuraScalata3.Text = Parametri(Par.rx_filo1).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
 
-                If retParametro(55, True) = False Then
+                If retParametro(Par.rx_filo2, True) = False Then
                     Return False
                 Else
-                    tbMisuraScalata4.Text = Parametri(55).ValoreLetto.ToString(stringa_misura) + " ohm"
+                    tbMisuraScalata4.Text = Parametri(Par.rx_filo2).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
             Case 23
                 ' Sensore di pressione

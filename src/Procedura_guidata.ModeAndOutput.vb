@@ -42,7 +42,7 @@ Partial Public Class Procedura_guidata
             LabelPWMOut.Text = My.Resources.LimitiUscitaImpulsiva
             ' In pulse output, clipping is off and locked at index 0, so the limits text below
             ' shows the PWM period instead.
-            Parametri(4).ValoreSet = False
+            Parametri(Par.tosatore).ValoreSet = False
             ComboBox_AbilitazioneTosatura1.SelectedIndex = 0
             ComboBox_AbilitazioneTosatura1.Enabled = False
 
@@ -72,20 +72,20 @@ Partial Public Class Procedura_guidata
 
         ' On every mode change these overwrite the stored output scale with the defaults just set:
         ' 0-100 for pulse output, 0-20 for current, 0-10 for voltage.
-        Parametri(11).ValoreSet = NumericUpDown_InizioScalaUscita1.Value
-        Parametri(12).ValoreSet = NumericUpDown_FineScalaUscita1.Value
+        Parametri(Par.output1_start_scale).ValoreSet = NumericUpDown_InizioScalaUscita1.Value
+        Parametri(Par.output1_stop_scale).ValoreSet = NumericUpDown_FineScalaUscita1.Value
 
 
-        If Parametri(4).ValoreSet = False Then
+        If Parametri(Par.tosatore).ValoreSet = False Then
             If retStatoDigitalOut() = True Then
-                TextBox_LimitiUscita.Text = My.Resources.PeriodoPWM & " " & Parametri(28).ValoreSet.ToString("0.00") & " SEC"
+                TextBox_LimitiUscita.Text = My.Resources.PeriodoPWM & " " & Parametri(Par.periodo_pwm_out).ValoreSet.ToString("0.00") & " SEC"
             ElseIf retStatoOutTensione() Then
                 TextBox_LimitiUscita.Text = "0 V - 10.5 V"
             Else
                 TextBox_LimitiUscita.Text = "0 mA - 21 mA"
             End If
         Else
-            TextBox_LimitiUscita.Text = Parametri(19).ValoreSet.ToString("0.00") & UnitaMisura_Uscita1 & " - " & Parametri(18).ValoreSet.ToString("0.00") & UnitaMisura_Uscita1
+            TextBox_LimitiUscita.Text = Parametri(Par.tosatore1_inf).ValoreSet.ToString("0.00") & UnitaMisura_Uscita1 & " - " & Parametri(Par.tosatore1_sup).ValoreSet.ToString("0.00") & UnitaMisura_Uscita1
         End If
 
         ' This overrides the enable state of DratefenGroupBox_PID set at the top. The box ends up
@@ -99,28 +99,28 @@ Partial Public Class Procedura_guidata
             DratefenGroupBox_PID.Enabled = False
         End If
 
-        ' Parametri(13) maps onto the two sub-combos. Modes 0, 1 and 4 use the analog combo at
+        ' Parametri(Par.ModalitaFunzionamento) maps onto the two sub-combos. Modes 0, 1 and 4 use the analog combo at
         ' index 0, 1 and 2. Modes 2, 3 and 5 use the digital combo at index 0, 1 and 2. Any other
         ' value falls to digital index 2. Selecting an index raises the sub-combo handler, which
         ' sets ComboBox_ModFunz and re-enters this method. The loop ends because reselecting an
         ' unchanged index raises no event, so the two mappings must stay inverse to each other.
-        If Parametri(13).ValoreSet = 0 Then
+        If Parametri(Par.ModalitaFunzionamento).ValoreSet = 0 Then
             ComboBox_ModalitaPIDAnalogico.Visible = True
             ComboBox_ModalitaPIDAnalogico.SelectedIndex = 0
             ComboBox_ModalitaPIDDigitale.Visible = False
-        ElseIf Parametri(13).ValoreSet = 1 Then
+        ElseIf Parametri(Par.ModalitaFunzionamento).ValoreSet = 1 Then
             ComboBox_ModalitaPIDAnalogico.Visible = True
             ComboBox_ModalitaPIDAnalogico.SelectedIndex = 1
             ComboBox_ModalitaPIDDigitale.Visible = False
-        ElseIf Parametri(13).ValoreSet = 2 Then
+        ElseIf Parametri(Par.ModalitaFunzionamento).ValoreSet = 2 Then
             ComboBox_ModalitaPIDDigitale.Visible = True
             ComboBox_ModalitaPIDDigitale.SelectedIndex = 0
             ComboBox_ModalitaPIDAnalogico.Visible = False
-        ElseIf Parametri(13).ValoreSet = 3 Then
+        ElseIf Parametri(Par.ModalitaFunzionamento).ValoreSet = 3 Then
             ComboBox_ModalitaPIDDigitale.Visible = True
             ComboBox_ModalitaPIDDigitale.SelectedIndex = 1
             ComboBox_ModalitaPIDAnalogico.Visible = False
-        ElseIf Parametri(13).ValoreSet = 4 Then
+        ElseIf Parametri(Par.ModalitaFunzionamento).ValoreSet = 4 Then
             ComboBox_ModalitaPIDAnalogico.Visible = True
             ComboBox_ModalitaPIDAnalogico.SelectedIndex = 2
             ComboBox_ModalitaPIDDigitale.Visible = False
@@ -149,9 +149,9 @@ Partial Public Class Procedura_guidata
             ' Pulse output stores the fault as 0 or 100 from the combo index. When the output type
             ' has just changed, the block below overwrites it with NumericUpDown_Fault1.Value.
             If ComboBoxFaultDigitale.SelectedIndex = 0 Then
-                Parametri(26).ValoreSet = 0
+                Parametri(Par.fault_out1).ValoreSet = 0
             Else
-                Parametri(26).ValoreSet = 100
+                Parametri(Par.fault_out1).ValoreSet = 100
             End If
         ElseIf retStatoOutTensione() Then
             UnitaMisura_Uscita1 = "V"
@@ -172,17 +172,17 @@ Partial Public Class Procedura_guidata
 
         End If
         ' Last_type_out holds the output type of the previous call. Scale, fault and clip
-        ' parameters are reloaded from the controls only when Parametri(3) differs from it.
+        ' parameters are reloaded from the controls only when Parametri(Par.outputs_type) differs from it.
         ' Assigning it after the check is what lets the next call see a change.
-        If Parametri(3).ValoreSet <> Last_type_out Then
+        If Parametri(Par.outputs_type).ValoreSet <> Last_type_out Then
             'sono cambiato i limiti di uscita, resetto i nuovi parametri con i default
-            Parametri(11).ValoreSet = NumericUpDown_InizioScalaUscita1.Value
-            Parametri(12).ValoreSet = NumericUpDown_FineScalaUscita1.Value
-            Parametri(26).ValoreSet = NumericUpDown_Fault1.Value
-            Parametri(18).ValoreSet = NumericUpDown_Tosatura1Sup.Value
-            Parametri(19).ValoreSet = NumericUpDown_Tosatura1Inf.Value
+            Parametri(Par.output1_start_scale).ValoreSet = NumericUpDown_InizioScalaUscita1.Value
+            Parametri(Par.output1_stop_scale).ValoreSet = NumericUpDown_FineScalaUscita1.Value
+            Parametri(Par.fault_out1).ValoreSet = NumericUpDown_Fault1.Value
+            Parametri(Par.tosatore1_sup).ValoreSet = NumericUpDown_Tosatura1Sup.Value
+            Parametri(Par.tosatore1_inf).ValoreSet = NumericUpDown_Tosatura1Inf.Value
         End If
-        Last_type_out = Parametri(3).ValoreSet
+        Last_type_out = Parametri(Par.outputs_type).ValoreSet
 
         Label_UnitaMisuraUscita1_1.Text = UnitaMisura_Uscita1
         Label_UnitaMisuraUscita1_2.Text = UnitaMisura_Uscita1
@@ -206,7 +206,7 @@ Partial Public Class Procedura_guidata
     ''' Modes 4 and 5 are manual, and every other value counts as automatic.
     ''' </summary>
     Private Function retStatoManuale() As Boolean
-        If Parametri(13).ValoreSet = 4 Or Parametri(13).ValoreSet = 5 Then
+        If Parametri(Par.ModalitaFunzionamento).ValoreSet = 4 Or Parametri(Par.ModalitaFunzionamento).ValoreSet = 5 Then
             Return True
         Else
             Return False
@@ -223,14 +223,14 @@ Partial Public Class Procedura_guidata
     ''' PID runs in modes 0 and 2 and rescaling in 1 and 3. Manual modes are neither.
     ''' </summary>
     Private Function retStatoPID() As Boolean
-        If Parametri(13).ValoreSet = 0 Or Parametri(13).ValoreSet = 2 Then
+        If Parametri(Par.ModalitaFunzionamento).ValoreSet = 0 Or Parametri(Par.ModalitaFunzionamento).ValoreSet = 2 Then
             Return True
         Else
             Return False
         End If
     End Function
     Private Function retStatoRiscalatura() As Boolean
-        If Parametri(13).ValoreSet = 1 Or Parametri(13).ValoreSet = 3 Then
+        If Parametri(Par.ModalitaFunzionamento).ValoreSet = 1 Or Parametri(Par.ModalitaFunzionamento).ValoreSet = 3 Then
             Return True
         Else
             Return False
@@ -240,7 +240,7 @@ Partial Public Class Procedura_guidata
     ''' Modes 0, 1 and 4 are analog output. Every other value, 5 included, is pulse output.
     ''' </summary>
     Private Function retStatoAnalogOut() As Boolean
-        If Parametri(13).ValoreSet = 0 Or Parametri(13).ValoreSet = 1 Or Parametri(13).ValoreSet = 4 Then
+        If Parametri(Par.ModalitaFunzionamento).ValoreSet = 0 Or Parametri(Par.ModalitaFunzionamento).ValoreSet = 1 Or Parametri(Par.ModalitaFunzionamento).ValoreSet = 4 Then
             Return True
         Else
             Return False
@@ -255,7 +255,7 @@ Partial Public Class Procedura_guidata
     End Function
     Private Function retStatoOutTensione() As Boolean
         ' Only 0 means voltage. Any other output type is treated as current.
-        If Parametri(3).ValoreSet = 0 Then
+        If Parametri(Par.outputs_type).ValoreSet = 0 Then
             Return True
         End If
         Return False
@@ -267,7 +267,7 @@ Partial Public Class Procedura_guidata
         Return True
     End Function
     Private Sub ComboBox_ModFunz_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_ModFunz.SelectedIndexChanged
-        Parametri(13).ValoreSet = ComboBox_ModFunz.SelectedIndex
+        Parametri(Par.ModalitaFunzionamento).ValoreSet = ComboBox_ModFunz.SelectedIndex
         Call ImpostaModalitaFunzionamento()
     End Sub
 
@@ -291,8 +291,8 @@ Partial Public Class Procedura_guidata
         ' that moves the combo to index 1 runs the combo handler, which replaces the fault with 10
         ' or 20.
         If Dim_Parametri_inizializzato Then
-            Parametri(26).ValoreSet = NumericUpDown_Fault1.Value
-            If Parametri(26).ValoreSet = 0 Then
+            Parametri(Par.fault_out1).ValoreSet = NumericUpDown_Fault1.Value
+            If Parametri(Par.fault_out1).ValoreSet = 0 Then
                 ComboBoxFaultDigitale.SelectedIndex = 0
             Else
                 ComboBoxFaultDigitale.SelectedIndex = 1
@@ -302,17 +302,17 @@ Partial Public Class Procedura_guidata
     Private Sub ComboBoxFaultDigitale_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFaultDigitale.SelectedIndexChanged
         If retStatoDigitalOut() Then
             If ComboBoxFaultDigitale.SelectedIndex = 0 Then
-                Parametri(26).ValoreSet = 0
+                Parametri(Par.fault_out1).ValoreSet = 0
             ElseIf retStatoOutTensione() Then
-                Parametri(26).ValoreSet = 10
+                Parametri(Par.fault_out1).ValoreSet = 10
             Else
-                Parametri(26).ValoreSet = 20
+                Parametri(Par.fault_out1).ValoreSet = 20
             End If
 
             ' Writing the value raises NumericUpDown_Fault1_ValueChanged, which stores it again in
-            ' Parametri(26) and reselects index 1 for any nonzero value. Since the index is
+            ' Parametri(Par.fault_out1) and reselects index 1 for any nonzero value. Since the index is
             ' unchanged, no further event fires.
-            NumericUpDown_Fault1.Value = Parametri(26).ValoreSet
+            NumericUpDown_Fault1.Value = Parametri(Par.fault_out1).ValoreSet
             NumericUpDown_Fault1.Update()
         End If
     End Sub
@@ -338,18 +338,18 @@ Partial Public Class Procedura_guidata
     Private Sub NumericUpDown_Tosatura1Sup_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Tosatura1Sup.ValueChanged
         ' The stored clip changes only after initialisation, but the limits label refreshes every
         ' time.
-        If Dim_Parametri_inizializzato Then Parametri(18).ValoreSet = NumericUpDown_Tosatura1Sup.Value
+        If Dim_Parametri_inizializzato Then Parametri(Par.tosatore1_sup).ValoreSet = NumericUpDown_Tosatura1Sup.Value
         Call Aggiorna_LabelLimitiUscita1()
     End Sub
     Private Sub NumericUpDown_Tosatura1Inf_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Tosatura1Inf.ValueChanged
-        If Dim_Parametri_inizializzato Then Parametri(19).ValoreSet = NumericUpDown_Tosatura1Inf.Value
+        If Dim_Parametri_inizializzato Then Parametri(Par.tosatore1_inf).ValoreSet = NumericUpDown_Tosatura1Inf.Value
         Call Aggiorna_LabelLimitiUscita1()
     End Sub
 
     '------------------------------------------------------------------------------------------------
     '---BURN - CONFIGURAZIONE
     Private Sub ComboBox_BurnAttivo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_BurnAttivo.SelectedIndexChanged
-        If Dim_Parametri_inizializzato Then Parametri(8).ValoreSet = ComboBox_BurnAttivo.SelectedIndex
+        If Dim_Parametri_inizializzato Then Parametri(Par.burn).ValoreSet = ComboBox_BurnAttivo.SelectedIndex
         If ComboBox_BurnAttivo.SelectedIndex = 0 Then
             DratefenGroupBox_Burn.Enabled = False
         Else
@@ -420,12 +420,12 @@ Partial Public Class Procedura_guidata
         ' index, so the pair does not recurse.
         ComboBox_TestCFG_AzionePID.SelectedIndex = ComboBox_AzionePID.SelectedIndex
 
-        Parametri(14).ValoreSet = ComboBox_AzionePID.SelectedIndex
+        Parametri(Par.AzionePID).ValoreSet = ComboBox_AzionePID.SelectedIndex
     End Sub
 
     Private Sub ComboBox_TestCFG_AzionePID_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_TestCFG_AzionePID.SelectedIndexChanged
         ComboBox_AzionePID.SelectedIndex = ComboBox_TestCFG_AzionePID.SelectedIndex
-        Parametri(14).ValoreSet = ComboBox_TestCFG_AzionePID.SelectedIndex
+        Parametri(Par.AzionePID).ValoreSet = ComboBox_TestCFG_AzionePID.SelectedIndex
 
     End Sub
 
@@ -436,9 +436,9 @@ Partial Public Class Procedura_guidata
     Private Sub CheckBoxSlowrateEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSlowrateEnable.CheckedChanged
         If Dim_Parametri_inizializzato Then
             If CheckBoxSlowrateEnable.Checked Then
-                Parametri(30).ValoreSet = 1
+                Parametri(Par.abilitazione_slowrate).ValoreSet = 1
             Else
-                Parametri(30).ValoreSet = 0
+                Parametri(Par.abilitazione_slowrate).ValoreSet = 0
             End If
         End If
         NumericUpDownSlowrate.Enabled = CheckBoxSlowrateEnable.Checked
@@ -555,7 +555,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub CmbBoxInputType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbBoxInputType.SelectedIndexChanged
-        Parametri(2).ValoreSet = CmbBoxInputType.SelectedIndex
+        Parametri(Par.type_inp).ValoreSet = CmbBoxInputType.SelectedIndex
         Call ImpostaTipoIngresso(CmbBoxInputType.SelectedIndex)
     End Sub
 
@@ -564,22 +564,22 @@ Partial Public Class Procedura_guidata
     Private Sub nudFineScala1_ValueChanged(sender As Object, e As EventArgs) Handles nudFineScala1.ValueChanged
         ' As in the other handlers, values changed before Dim_Parametri_inizializzato is set are
         ' not stored in Parametri.
-        If Dim_Parametri_inizializzato Then Parametri(10).ValoreSet = nudFineScala1.Value
+        If Dim_Parametri_inizializzato Then Parametri(Par.input_stop_scale).ValoreSet = nudFineScala1.Value
     End Sub
 
     Private Sub nudInizioScala1_ValueChanged(sender As Object, e As EventArgs) Handles nudInizioScala1.ValueChanged
-        If Dim_Parametri_inizializzato Then Parametri(9).ValoreSet = nudInizioScala1.Value
+        If Dim_Parametri_inizializzato Then Parametri(Par.input_start_scale).ValoreSet = nudInizioScala1.Value
     End Sub
 
     Private Sub NumericUpDown_PeriodoPWMOut_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown_PeriodoPWMOut.ValueChanged
-        If Dim_Parametri_inizializzato Then Parametri(28).ValoreSet = NumericUpDown_PeriodoPWMOut.Value
+        If Dim_Parametri_inizializzato Then Parametri(Par.periodo_pwm_out).ValoreSet = NumericUpDown_PeriodoPWMOut.Value
     End Sub
 
     Private Sub NumericUpDownDurataMinimoOFF_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDownDurataMinimoOFF.ValueChanged
-        If Dim_Parametri_inizializzato Then Parametri(70).ValoreSet = NumericUpDownDurataMinimoOFF.Value
+        If Dim_Parametri_inizializzato Then Parametri(Par.durata_min_OFF).ValoreSet = NumericUpDownDurataMinimoOFF.Value
     End Sub
 
     Private Sub NumericUpDownDurataMinimoON_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDownDurataMinimoON.ValueChanged
-        If Dim_Parametri_inizializzato Then Parametri(69).ValoreSet = NumericUpDownDurataMinimoON.Value
+        If Dim_Parametri_inizializzato Then Parametri(Par.durata_min_ON).ValoreSet = NumericUpDownDurataMinimoON.Value
     End Sub
 End Class

@@ -7,7 +7,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub NumericUpDownModbusNewAddr_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownModbusNewAddr.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(22).ValoreSet = NumericUpDownModbusNewAddr.Value
+            Parametri(Par.address).ValoreSet = NumericUpDownModbusNewAddr.Value
             If NumericUpDownModbusNewAddr.Value < 64 Then
                 ' Bits 6-7 of ValSwitch hold the baud index and bits 0-5 hold the address, so
                 ' clearing with 192 keeps the baud bits. At 64 or more the switch keeps the
@@ -24,22 +24,22 @@ Partial Public Class Procedura_guidata
     Private Sub ComboBoxNewBaud_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNewBaud.SelectedIndexChanged
         If Dim_Parametri_inizializzato Then
             ' Stores the list position, not a baud value. With no selection this is -1.
-            Parametri(24).ValoreSet = ComboBoxNewBaud.SelectedIndex
+            Parametri(Par.baudrate).ValoreSet = ComboBoxNewBaud.SelectedIndex
             ' Only baud list positions 3 to 6 have a switch setting, and other positions leave the
             ' dip combo unchanged.
-            If Parametri(24).ValoreSet > 2 And Parametri(24).ValoreSet < 7 Then
-                ComboBoxNewBaudDip.SelectedIndex = Parametri(24).ValoreSet - 3
+            If Parametri(Par.baudrate).ValoreSet > 2 And Parametri(Par.baudrate).ValoreSet < 7 Then
+                ComboBoxNewBaudDip.SelectedIndex = Parametri(Par.baudrate).ValoreSet - 3
             End If
         End If
     End Sub
     Private Sub ComboBoxNewParity_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNewParity.SelectedIndexChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(23).ValoreSet = ComboBoxNewParity.SelectedIndex
+            Parametri(Par.parity).ValoreSet = ComboBoxNewParity.SelectedIndex
         End If
     End Sub
     Private Sub NumericUpDownDelay_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownDelay.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(25).ValoreSet = NumericUpDownDelay.Value
+            Parametri(Par.timeout).ValoreSet = NumericUpDownDelay.Value
         End If
     End Sub
     ''' <summary>
@@ -48,7 +48,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub ComboBoxNewBaudDip_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNewBaudDip.SelectedIndexChanged
         ' Dip positions 0-3 are baud list positions 3-6. This sets ComboBoxNewBaud, whose handler
-        ' maps the index back with -3 and stores it in Parametri(24).
+        ' maps the index back with -3 and stores it in Parametri(Par.baudrate).
         ComboBoxNewBaud.SelectedIndex = ComboBoxNewBaudDip.SelectedIndex + 3
 
         ' The address bits are kept, and the dip index is shifted into bits 6-7. For example,
@@ -69,63 +69,63 @@ Partial Public Class Procedura_guidata
 
     Private Sub NumericUpDown_InizioScalaUscita1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_InizioScalaUscita1.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(11).ValoreSet = NumericUpDown_InizioScalaUscita1.Value
+            Parametri(Par.output1_start_scale).ValoreSet = NumericUpDown_InizioScalaUscita1.Value
         End If
     End Sub
     Private Sub NumericUpDown_FineScalaUscita1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_FineScalaUscita1.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(12).ValoreSet = NumericUpDown_FineScalaUscita1.Value
+            Parametri(Par.output1_stop_scale).ValoreSet = NumericUpDown_FineScalaUscita1.Value
         End If
     End Sub
     Private Sub NumericUpDownSlowrate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSlowrate.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(29).ValoreSet = NumericUpDownSlowrate.Value
+            Parametri(Par.slowrate).ValoreSet = NumericUpDownSlowrate.Value
         End If
     End Sub
     Private Sub NumericUpDown_Proporzionale_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Proporzionale.ValueChanged
-        ' The Set control's own handler stores the gain in Parametri(15). A value outside that
+        ' The Set control's own handler stores the gain in Parametri(Par.proporzionale). A value outside that
         ' control's Minimum/Maximum throws ArgumentOutOfRangeException.
         NumericUpDown_SetProporzionale.Value = NumericUpDown_Proporzionale.Value
     End Sub
     Private Sub NumericUpDown_Integrale_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Integrale.ValueChanged
-        ' Stored by the Set control's handler into Parametri(20).
+        ' Stored by the Set control's handler into Parametri(Par.integrale).
         NumericUpDown_SetIntegrale.Value = NumericUpDown_Integrale.Value
     End Sub
     Private Sub NumericUpDown_Derivata_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Derivata.ValueChanged
-        ' Stored by the Set control's handler into Parametri(21).
+        ' Stored by the Set control's handler into Parametri(Par.derivata).
         NumericUpDown_SetDerivata.Value = NumericUpDown_Derivata.Value
     End Sub
 
 
     Private Sub NumericUpDown_SetProporzionale_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_SetProporzionale.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(15).ValoreSet = NumericUpDown_SetProporzionale.Value
+            Parametri(Par.proporzionale).ValoreSet = NumericUpDown_SetProporzionale.Value
         End If
     End Sub
     Private Sub NumericUpDown_SetIntegrale_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_SetIntegrale.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(20).ValoreSet = NumericUpDown_SetIntegrale.Value
+            Parametri(Par.integrale).ValoreSet = NumericUpDown_SetIntegrale.Value
         End If
     End Sub
     Private Sub NumericUpDown_SetDerivata_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_SetDerivata.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(21).ValoreSet = NumericUpDown_SetDerivata.Value
+            Parametri(Par.derivata).ValoreSet = NumericUpDown_SetDerivata.Value
         End If
     End Sub
     Private Sub NumericUpDown_ResetManuale_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_ResetManuale.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(16).ValoreSet = NumericUpDown_ResetManuale.Value
+            Parametri(Par.reset_manuale).ValoreSet = NumericUpDown_ResetManuale.Value
         End If
     End Sub
     Private Sub NumericUpDown_SetSetpoint_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_SetSetpoint.ValueChanged
         If Dim_Parametri_inizializzato Then
-            Parametri(27).ValoreSet = NumericUpDown_SetSetpoint.Value
+            Parametri(Par.setpoint_pid).ValoreSet = NumericUpDown_SetSetpoint.Value
         End If
     End Sub
     Private Sub ComboBox_ColdJunction_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_ColdJunction.SelectedIndexChanged
         If Dim_Parametri_inizializzato Then
             ' Stores the list position of the chosen cold-junction mode.
-            Parametri(5).ValoreSet = ComboBox_ColdJunction.SelectedIndex
+            Parametri(Par.cold_junction).ValoreSet = ComboBox_ColdJunction.SelectedIndex
         End If
     End Sub
 #End Region

@@ -31,7 +31,7 @@ Partial Public Class Procedura_guidata
             Return False
         Else
             'Legge
-            If (Parametri(indice).Formato = 4 Or Parametri(indice).Formato = 5) Then
+            If (Parametri(indice).Formato = _LONG_ Or Parametri(indice).Formato = _FLOAT_) Then
                 ' Formats 4 and 5 span two consecutive holding registers; all the others are read
                 ' from one.
                 retValue = Modbus.Read_Holding_Registers(Registro(Parametri(indice).Indirizzo), 2)
@@ -49,26 +49,26 @@ Partial Public Class Procedura_guidata
                 Return False
             End If
             'Ora che ho il registro, leggo il valore
-            If Parametri(indice).Formato = 4 Then
+            If Parametri(indice).Formato = _LONG_ Then
                 Parametri(indice).ValoreLetto = retValue(0) * 65536L + retValue(1)
-            ElseIf Parametri(indice).Formato = 5 Then
+            ElseIf Parametri(indice).Formato = _FLOAT_ Then
                 Parametri(indice).ValoreLetto = getFloat(retValue, 0)
             Else
 
-                If Parametri(indice).Formato = 3 Then
+                If Parametri(indice).Formato = _SIGNED_SHORT_ Then
                     'INT16
                     If retValue(0) > 32767 Then
                         Parametri(indice).ValoreLetto = retValue(0) - 65536
                     Else
                         Parametri(indice).ValoreLetto = retValue(0)
                     End If
-                ElseIf Parametri(indice).Formato = 2 Then
+                ElseIf Parametri(indice).Formato = _UNSIGNED_SHORT_ Then
                     'UINT16
                     Parametri(indice).ValoreLetto = retValue(0)
-                ElseIf Parametri(indice).Formato = 1 Then
+                ElseIf Parametri(indice).Formato = _BYTE_BASSO_ Then
                     'UINT8(byte low)
                     Parametri(indice).ValoreLetto = retValue(0) And 255 'byte basso
-                ElseIf Parametri(indice).Formato = 0 Then
+                ElseIf Parametri(indice).Formato = _BYTE_ALTO_ Then
                     'UINT8(byte high)
                     Parametri(indice).ValoreLetto = CSng((retValue(0) And 65280) / 256)
                 End If
@@ -115,7 +115,7 @@ Partial Public Class Procedura_guidata
             ' From here on valore is in raw device units, so 23.5 with Divisore 10 becomes 235.
             valore = valore * Parametri(indice).Divisore
             'Legge
-            If Parametri(indice).Formato = 1 Or Parametri(indice).Formato = 0 Then
+            If Parametri(indice).Formato = _BYTE_BASSO_ Or Parametri(indice).Formato = _BYTE_ALTO_ Then
                 ' Formats 0 and 1 each own one byte of a register whose other byte belongs to
                 ' something else, so the whole register is read first and that other byte is
                 ' written back unchanged.
@@ -130,28 +130,28 @@ Partial Public Class Procedura_guidata
                 End If
             End If
             'Ora modifico il parametro e lo scrivo
-            If Parametri(indice).Formato = 4 Then
+            If Parametri(indice).Formato = _LONG_ Then
                 'LONG
                 MyLongRegister = CInt(valore \ 65536)
                 retValue(0) = MyLongRegister
                 MyShortRegister = CInt(valore And 65535)
                 retValue(1) = MyShortRegister
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 2, retValue)
-            ElseIf Parametri(indice).Formato = 5 Then
+            ElseIf Parametri(indice).Formato = _FLOAT_ Then
                 'FLOAT
                 setFloat(retValue, 0, CSng(valore))
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 2, retValue)
-            ElseIf Parametri(indice).Formato = 3 Then
+            ElseIf Parametri(indice).Formato = _SIGNED_SHORT_ Then
                 'INT16
                 MyShortRegister = CInt(valore)
                 retValue(0) = MyShortRegister
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 1, retValue)
-            ElseIf Parametri(indice).Formato = 2 Then
+            ElseIf Parametri(indice).Formato = _UNSIGNED_SHORT_ Then
                 'UINT16
                 MyShortRegister = CInt(valore)
                 retValue(0) = MyShortRegister
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 1, retValue)
-            ElseIf Parametri(indice).Formato = 1 Then
+            ElseIf Parametri(indice).Formato = _BYTE_BASSO_ Then
                 'UINT8(byte low)
                 retValue_c(0) = CInt(valore)
                 retValue_c(0) = retValue_c(0) And 255 'byte basso
@@ -160,7 +160,7 @@ Partial Public Class Procedura_guidata
                 ' kept and 0x1234 is written.
                 retValue(0) = retValue(0) + retValue_c(0)  'compongo il numero da scrivere nel registro sfruttandolo dalla lettura che ho precedentemente effettuato
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 1, retValue)
-            ElseIf Parametri(indice).Formato = 0 Then
+            ElseIf Parametri(indice).Formato = _BYTE_ALTO_ Then
                 'UINT8(byte high)
                 retValue_c(0) = CInt(valore)
                 retValue_c(0) = retValue_c(0) * 256  'sposto il byte alto
@@ -206,7 +206,7 @@ Partial Public Class Procedura_guidata
             Modbus.Address = addr
             ' Parameter 0 must answer 66 for the port to count as the device; any other reply, or
             ' no reply, is treated as not found and the port is closed.
-            If retParametro(0, False) AndAlso Parametri(0).ValoreLetto = 66 Then
+            If retParametro(Par.machine_id, False) AndAlso Parametri(Par.machine_id).ValoreLetto = 66 Then
                 Return True
             Else
                 Seriale.Serial_Close()
@@ -235,8 +235,8 @@ Partial Public Class Procedura_guidata
             Modbus.Address = addr
             ' If parameter 1 cannot be read, execution reaches the end of the function and the
             ' default False is returned.
-            If retParametro(1, False) Then
-                fw = CInt(Parametri(1).ValoreLetto)
+            If retParametro(Par.fw_rel, False) Then
+                fw = CInt(Parametri(Par.fw_rel).ValoreLetto)
                 ' Firmware below 2172 is refused and the state is shown as not connected.
                 If fw < 2172 Then
                     visualizzaMsg(My.Resources.FwError)
@@ -578,38 +578,38 @@ Partial Public Class Procedura_guidata
                 System.IO.File.Create(filename).Close()
                 ' Every key written here is read back by btnLoadFile_Click; a key added on one
                 ' side needs the same key on the other.
-                Encode_Cmb(filename, CmbBoxInputType, 2)
-                Me.ScriviParametro(filename, 9)
-                Me.ScriviParametro(filename, 10)
-                Encode_Cmb(filename, ComboBox_ColdJunction, 5)
-                ScriviParametro(filename, 6)
-                Encode_Cmb(filename, ComboBox_REIEZIONE_REALE, 7)
-                Encode_Cmb(filename, ComboBox_BurnAttivo, 8)
-                ScriviParametro(filename, 26)
-                Encode_Cmb(filename, ComboBoxTipoUscita1, 3)
-                ScriviParametro(filename, 11) 'inizio scala
-                ScriviParametro(filename, 12) 'fine scala
-                Encode_Cmb(filename, ComboBoxTipoUscita1, 3)
-                Encode_Cmb(filename, ComboBox_AbilitazioneTosatura1, 4)
-                ScriviParametro(filename, 18)
-                ScriviParametro(filename, 19)
-                ScriviParametro(filename, 27)
-                ScriviParametro(filename, 15)
-                ScriviParametro(filename, 20)
-                ScriviParametro(filename, 21)
-                ScriviParametro(filename, 16)
-                Encode_Cmb(filename, ComboBox_ModFunz, 13)
-                Encode_Cmb(filename, ComboBox_AzionePID, 14)
-                ScriviParametro(filename, 28)
-                ScriviParametro(filename, 70)
-                ScriviParametro(filename, 69)
-                ScriviParametro(filename, 30)
-                ScriviParametro(filename, 29)
-                ScriviParametro(filename, 22)
-                Encode_Cmb(filename, ComboBoxNewBaud, 24)
-                Encode_Cmb(filename, ComboBoxNewParity, 23)
-                ScriviParametro(filename, 25)
-                Encode_Cmb(filename, cmbMBon, 58)
+                Encode_Cmb(filename, CmbBoxInputType, Par.type_inp)
+                Me.ScriviParametro(filename, Par.input_start_scale)
+                Me.ScriviParametro(filename, Par.input_stop_scale)
+                Encode_Cmb(filename, ComboBox_ColdJunction, Par.cold_junction)
+                ScriviParametro(filename, Par.filter_level)
+                Encode_Cmb(filename, ComboBox_REIEZIONE_REALE, Par.rejection)
+                Encode_Cmb(filename, ComboBox_BurnAttivo, Par.burn)
+                ScriviParametro(filename, Par.fault_out1)
+                Encode_Cmb(filename, ComboBoxTipoUscita1, Par.outputs_type)
+                ScriviParametro(filename, Par.output1_start_scale) 'inizio scala
+                ScriviParametro(filename, Par.output1_stop_scale) 'fine scala
+                Encode_Cmb(filename, ComboBoxTipoUscita1, Par.outputs_type)
+                Encode_Cmb(filename, ComboBox_AbilitazioneTosatura1, Par.tosatore)
+                ScriviParametro(filename, Par.tosatore1_sup)
+                ScriviParametro(filename, Par.tosatore1_inf)
+                ScriviParametro(filename, Par.setpoint_pid)
+                ScriviParametro(filename, Par.proporzionale)
+                ScriviParametro(filename, Par.integrale)
+                ScriviParametro(filename, Par.derivata)
+                ScriviParametro(filename, Par.reset_manuale)
+                Encode_Cmb(filename, ComboBox_ModFunz, Par.ModalitaFunzionamento)
+                Encode_Cmb(filename, ComboBox_AzionePID, Par.AzionePID)
+                ScriviParametro(filename, Par.periodo_pwm_out)
+                ScriviParametro(filename, Par.durata_min_OFF)
+                ScriviParametro(filename, Par.durata_min_ON)
+                ScriviParametro(filename, Par.abilitazione_slowrate)
+                ScriviParametro(filename, Par.slowrate)
+                ScriviParametro(filename, Par.address)
+                Encode_Cmb(filename, ComboBoxNewBaud, Par.baudrate)
+                Encode_Cmb(filename, ComboBoxNewParity, Par.parity)
+                ScriviParametro(filename, Par.timeout)
+                Encode_Cmb(filename, cmbMBon, Par.dipswitch)
             End If
         Catch ex As Exception
             visualizzaMsgErrore(My.Resources.ErrSaveFile, ex)
@@ -629,39 +629,39 @@ Partial Public Class Procedura_guidata
                 ' Any exception, such as an unreadable entry or a value outside a control's
                 ' Minimum..Maximum, stops the load at that point. Controls set before it keep
                 ' their new values, and the error message is shown.
-                Decode_Cmb(filename, CmbBoxInputType, 2)
-                nudInizioScala1.Value = CDec(LeggiParametro(filename, 9))
-                nudFineScala1.Value = CDec(LeggiParametro(filename, 10))
-                Decode_Cmb(filename, ComboBox_ColdJunction, 5)
-                TrackBar_Filtraggio.Value = CInt(LeggiParametro(filename, 6))
-                Decode_Cmb(filename, ComboBox_REIEZIONE_REALE, 7)
-                Decode_Cmb(filename, ComboBox_BurnAttivo, 8)
-                Decode_Cmb(filename, ComboBox_ModFunz, 13)
-                Decode_Cmb(filename, ComboBox_AzionePID, 14)
-                Decode_Cmb(filename, ComboBoxTipoUscita1, 3)
-                NumericUpDown_Fault1.Value = CDec(LeggiParametro(filename, 26))
-                NumericUpDown_InizioScalaUscita1.Value = CDec(LeggiParametro(filename, 11))
-                NumericUpDown_FineScalaUscita1.Value = CDec(LeggiParametro(filename, 12))
-                Decode_Cmb(filename, ComboBox_AbilitazioneTosatura1, 4)
-                NumericUpDown_Tosatura1Sup.Value = CDec(LeggiParametro(filename, 18))
-                NumericUpDown_Tosatura1Inf.Value = CDec(LeggiParametro(filename, 19))
-                NumericUpDown_SetSetpoint.Value = CDec(LeggiParametro(filename, 27))
-                NumericUpDown_SetProporzionale.Value = CDec(LeggiParametro(filename, 15))
-                NumericUpDown_SetIntegrale.Value = CDec(LeggiParametro(filename, 20))
-                NumericUpDown_SetDerivata.Value = CDec(LeggiParametro(filename, 21))
-                NumericUpDown_ResetManuale.Value = CDec(LeggiParametro(filename, 16))
-                NumericUpDown_PeriodoPWMOut.Value = CDec(LeggiParametro(filename, 28))
-                NumericUpDownDurataMinimoON.Value = CDec(LeggiParametro(filename, 69))
-                NumericUpDownDurataMinimoOFF.Value = CDec(LeggiParametro(filename, 70))
-                Decode_Cmb(filename, ComboBox_ModFunz, 13)
-                Decode_Cmb(filename, cmbMBon, 58)
-                NumericUpDownModbusNewAddr.Value = CDec(LeggiParametro(filename, 22))
-                Decode_Cmb(filename, ComboBoxNewBaud, 24)
-                Decode_Cmb(filename, ComboBoxNewParity, 23)
-                NumericUpDownDelay.Value = CDec(LeggiParametro(filename, 25))
-                NumericUpDownSlowrate.Value = CDec(LeggiParametro(filename, 29))
+                Decode_Cmb(filename, CmbBoxInputType, Par.type_inp)
+                nudInizioScala1.Value = CDec(LeggiParametro(filename, Par.input_start_scale))
+                nudFineScala1.Value = CDec(LeggiParametro(filename, Par.input_stop_scale))
+                Decode_Cmb(filename, ComboBox_ColdJunction, Par.cold_junction)
+                TrackBar_Filtraggio.Value = CInt(LeggiParametro(filename, Par.filter_level))
+                Decode_Cmb(filename, ComboBox_REIEZIONE_REALE, Par.rejection)
+                Decode_Cmb(filename, ComboBox_BurnAttivo, Par.burn)
+                Decode_Cmb(filename, ComboBox_ModFunz, Par.ModalitaFunzionamento)
+                Decode_Cmb(filename, ComboBox_AzionePID, Par.AzionePID)
+                Decode_Cmb(filename, ComboBoxTipoUscita1, Par.outputs_type)
+                NumericUpDown_Fault1.Value = CDec(LeggiParametro(filename, Par.fault_out1))
+                NumericUpDown_InizioScalaUscita1.Value = CDec(LeggiParametro(filename, Par.output1_start_scale))
+                NumericUpDown_FineScalaUscita1.Value = CDec(LeggiParametro(filename, Par.output1_stop_scale))
+                Decode_Cmb(filename, ComboBox_AbilitazioneTosatura1, Par.tosatore)
+                NumericUpDown_Tosatura1Sup.Value = CDec(LeggiParametro(filename, Par.tosatore1_sup))
+                NumericUpDown_Tosatura1Inf.Value = CDec(LeggiParametro(filename, Par.tosatore1_inf))
+                NumericUpDown_SetSetpoint.Value = CDec(LeggiParametro(filename, Par.setpoint_pid))
+                NumericUpDown_SetProporzionale.Value = CDec(LeggiParametro(filename, Par.proporzionale))
+                NumericUpDown_SetIntegrale.Value = CDec(LeggiParametro(filename, Par.integrale))
+                NumericUpDown_SetDerivata.Value = CDec(LeggiParametro(filename, Par.derivata))
+                NumericUpDown_ResetManuale.Value = CDec(LeggiParametro(filename, Par.reset_manuale))
+                NumericUpDown_PeriodoPWMOut.Value = CDec(LeggiParametro(filename, Par.periodo_pwm_out))
+                NumericUpDownDurataMinimoON.Value = CDec(LeggiParametro(filename, Par.durata_min_ON))
+                NumericUpDownDurataMinimoOFF.Value = CDec(LeggiParametro(filename, Par.durata_min_OFF))
+                Decode_Cmb(filename, ComboBox_ModFunz, Par.ModalitaFunzionamento)
+                Decode_Cmb(filename, cmbMBon, Par.dipswitch)
+                NumericUpDownModbusNewAddr.Value = CDec(LeggiParametro(filename, Par.address))
+                Decode_Cmb(filename, ComboBoxNewBaud, Par.baudrate)
+                Decode_Cmb(filename, ComboBoxNewParity, Par.parity)
+                NumericUpDownDelay.Value = CDec(LeggiParametro(filename, Par.timeout))
+                NumericUpDownSlowrate.Value = CDec(LeggiParametro(filename, Par.slowrate))
                 ' A nonzero stored value checks the box.
-                CheckBoxSlowrateEnable.Checked = (LeggiParametro(filename, 30) <> 0)
+                CheckBoxSlowrateEnable.Checked = (LeggiParametro(filename, Par.abilitazione_slowrate) <> 0)
                 ' A loaded file opens page 9 with Avanti disabled.
                 stato = 9
                 nuovaTab()

@@ -42,57 +42,57 @@ Partial Public Class Procedura_guidata
         Try
             Dim ff As String = default_ini
 
-            Decode_Cmb(ff, Me.CmbBoxInputType, 2)
+            Decode_Cmb(ff, Me.CmbBoxInputType, Par.type_inp)
             ' The input type is decoded and applied before its scale start and end are loaded.
-            ImpostaTipoIngresso(Parametri(2).ValoreSet)
-            Me.nudInizioScala1.Value = LeggiParametro(ff, 9)
-            Me.nudFineScala1.Value = LeggiParametro(ff, 10)
-            Decode_Cmb(ff, Me.ComboBox_ColdJunction, 5)
+            ImpostaTipoIngresso(Parametri(Par.type_inp).ValoreSet)
+            Me.nudInizioScala1.Value = LeggiParametro(ff, Par.input_start_scale)
+            Me.nudFineScala1.Value = LeggiParametro(ff, Par.input_stop_scale)
+            Decode_Cmb(ff, Me.ComboBox_ColdJunction, Par.cold_junction)
 
-            Me.TrackBar_Filtraggio.Value = LeggiParametro(ff, 6)
+            Me.TrackBar_Filtraggio.Value = LeggiParametro(ff, Par.filter_level)
 
-            Decode_Cmb(ff, Me.ComboBox_REIEZIONE_REALE, 7)
-            ImpostaReiezioni(Parametri(7).ValoreSet)
-            Decode_Cmb(ff, Me.ComboBox_BurnAttivo, 8)
+            Decode_Cmb(ff, Me.ComboBox_REIEZIONE_REALE, Par.rejection)
+            ImpostaReiezioni(Parametri(Par.rejection).ValoreSet)
+            Decode_Cmb(ff, Me.ComboBox_BurnAttivo, Par.burn)
 
-            Decode_Cmb(ff, Me.ComboBoxTipoUscita1, 3)
+            Decode_Cmb(ff, Me.ComboBoxTipoUscita1, Par.outputs_type)
             ImpostaTipoUscita()
-            Decode_Cmb(ff, Me.ComboBox_ModFunz, 13)
+            Decode_Cmb(ff, Me.ComboBox_ModFunz, Par.ModalitaFunzionamento)
             ImpostaModalitaFunzionamento()
-            Decode_Cmb(ff, Me.ComboBox_AzionePID, 14)
+            Decode_Cmb(ff, Me.ComboBox_AzionePID, Par.AzionePID)
 
 
-            Me.NumericUpDown_Fault1.Value = LeggiParametro(ff, 26)
-            Me.NumericUpDown_InizioScalaUscita1.Value = LeggiParametro(ff, 11)
-            Me.NumericUpDown_FineScalaUscita1.Value = LeggiParametro(ff, 12)
-            Decode_Cmb(ff, Me.ComboBox_AbilitazioneTosatura1, 4)
-            Me.NumericUpDown_Tosatura1Sup.Value = LeggiParametro(ff, 18)
-            Me.NumericUpDown_Tosatura1Inf.Value = LeggiParametro(ff, 19)
+            Me.NumericUpDown_Fault1.Value = LeggiParametro(ff, Par.fault_out1)
+            Me.NumericUpDown_InizioScalaUscita1.Value = LeggiParametro(ff, Par.output1_start_scale)
+            Me.NumericUpDown_FineScalaUscita1.Value = LeggiParametro(ff, Par.output1_stop_scale)
+            Decode_Cmb(ff, Me.ComboBox_AbilitazioneTosatura1, Par.tosatore)
+            Me.NumericUpDown_Tosatura1Sup.Value = LeggiParametro(ff, Par.tosatore1_sup)
+            Me.NumericUpDown_Tosatura1Inf.Value = LeggiParametro(ff, Par.tosatore1_inf)
 
-            Me.NumericUpDown_SetSetpoint.Value = LeggiParametro(ff, 27)
+            Me.NumericUpDown_SetSetpoint.Value = LeggiParametro(ff, Par.setpoint_pid)
 
-            Me.NumericUpDown_SetProporzionale.Value = LeggiParametro(ff, 15)
-            Me.NumericUpDown_SetIntegrale.Value = LeggiParametro(ff, 20)
-            Me.NumericUpDown_SetDerivata.Value = LeggiParametro(ff, 21)
-            Me.NumericUpDown_ResetManuale.Value = LeggiParametro(ff, 16)
+            Me.NumericUpDown_SetProporzionale.Value = LeggiParametro(ff, Par.proporzionale)
+            Me.NumericUpDown_SetIntegrale.Value = LeggiParametro(ff, Par.integrale)
+            Me.NumericUpDown_SetDerivata.Value = LeggiParametro(ff, Par.derivata)
+            Me.NumericUpDown_ResetManuale.Value = LeggiParametro(ff, Par.reset_manuale)
 
-            Me.NumericUpDown_PeriodoPWMOut.Value = LeggiParametro(ff, 28)
+            Me.NumericUpDown_PeriodoPWMOut.Value = LeggiParametro(ff, Par.periodo_pwm_out)
 
-            Me.NumericUpDownDurataMinimoON.Value = LeggiParametro(ff, 69)
-            Me.NumericUpDownDurataMinimoOFF.Value = LeggiParametro(ff, 70)
+            Me.NumericUpDownDurataMinimoON.Value = LeggiParametro(ff, Par.durata_min_ON)
+            Me.NumericUpDownDurataMinimoOFF.Value = LeggiParametro(ff, Par.durata_min_OFF)
 
 
-            Decode_Cmb(ff, Me.ComboBox_ModFunz, 13)
-            Decode_Cmb(ff, Me.cmbMBon, 58)
-            Me.NumericUpDownModbusNewAddr.Value = LeggiParametro(ff, 22)
-            Decode_Cmb(ff, Me.ComboBoxNewBaud, 24)
-            Decode_Cmb(ff, Me.ComboBoxNewParity, 23)
-            Me.NumericUpDownDelay.Value = LeggiParametro(ff, 25)
+            Decode_Cmb(ff, Me.ComboBox_ModFunz, Par.ModalitaFunzionamento)
+            Decode_Cmb(ff, Me.cmbMBon, Par.dipswitch)
+            Me.NumericUpDownModbusNewAddr.Value = LeggiParametro(ff, Par.address)
+            Decode_Cmb(ff, Me.ComboBoxNewBaud, Par.baudrate)
+            Decode_Cmb(ff, Me.ComboBoxNewParity, Par.parity)
+            Me.NumericUpDownDelay.Value = LeggiParametro(ff, Par.timeout)
 
-            Me.NumericUpDownSlowrate.Value = LeggiParametro(ff, 29)
+            Me.NumericUpDownSlowrate.Value = LeggiParametro(ff, Par.slowrate)
 
             ' Any nonzero value enables slow rate.
-            Me.CheckBoxSlowrateEnable.Checked = Not (LeggiParametro(ff, 30) = 0)
+            Me.CheckBoxSlowrateEnable.Checked = Not (LeggiParametro(ff, Par.abilitazione_slowrate) = 0)
 
 
         Catch ex As Exception
@@ -141,7 +141,7 @@ Partial Public Class Procedura_guidata
         If Not IsNothing(barra) Then
             Dim cnt_scrittura_tot As Integer = 0
             ' --- Fase 1: conto
-            For ii = 0 To 76
+            For ii = 0 To Par.NUMERO_PARAMETRI
                 ' This count has to match the number of Proc_AvanzamentoBarra calls below so the
                 ' bar ends full. Parametri needs at least 77 entries.
                 If Parametri(ii).EnableWrite Then cnt_scrittura_tot += 1
@@ -152,7 +152,7 @@ Partial Public Class Procedura_guidata
 
         ' Stops at the first failed write and returns False. Parameters written before it stay
         ' written on the device.
-        For ii = 0 To 76
+        For ii = 0 To Par.NUMERO_PARAMETRI
             If Parametri(ii).EnableWrite Then
                 If Not setParametro(ii, Nothing) Then
                     Return False
@@ -192,11 +192,11 @@ Partial Public Class Procedura_guidata
             ' writes 16. receiveModbus maps these back: bit 1 gives index 0, bit 16 gives index 2,
             ' and neither gives index 1.
             If Me.retStatoOutTensione Then
-                Me.Parametri(3).ValoreSet = 1
+                Me.Parametri(Par.outputs_type).ValoreSet = 1
             ElseIf Me.ComboBoxTipoUscita1.SelectedIndex = 1 Then
-                Me.Parametri(3).ValoreSet = 0
+                Me.Parametri(Par.outputs_type).ValoreSet = 0
             Else
-                Me.Parametri(3).ValoreSet = 16
+                Me.Parametri(Par.outputs_type).ValoreSet = 16
             End If
 
             If Not writeDevice(pBar1) Then
@@ -205,15 +205,15 @@ Partial Public Class Procedura_guidata
             End If
 
             ' --- Regola fw
-            If retParametro(1, False) Then
-                fw = Parametri(1).ValoreLetto
+            If retParametro(Par.fw_rel, False) Then
+                fw = Parametri(Par.fw_rel).ValoreLetto
                 If fw >= 2175 Then
-                    If Not setParametro(35, 48878) Then 'Abilita scrittura registri a tutti
+                    If Not setParametro(Par.command, 48878) Then 'Abilita scrittura registri a tutti
                         visualizzaMsg(My.Resources.Errore)
                     End If
                 End If
             End If
-            setParametro(35, 49568) 'Disabilita scrittura registri a schiavo (per prevenire la modifica dei registri di fabbrica)
+            setParametro(Par.command, 49568) 'Disabilita scrittura registri a schiavo (per prevenire la modifica dei registri di fabbrica)
             Proc_AvanzamentoBarra()
 
 
@@ -285,13 +285,13 @@ Partial Public Class Procedura_guidata
         Dim ii As Integer
 
         ' --- Fase 1: conto
-        For ii = 0 To 76
+        For ii = 0 To Par.NUMERO_PARAMETRI
             Dim cnt_lettura_tot As Integer = 0
             If Parametri(ii).EnableTestCfg Then cnt_lettura_tot += 1
         Next
 
 
-        For ii = 0 To 76
+        For ii = 0 To Par.NUMERO_PARAMETRI
             If Parametri(ii).EnableTestCfg Then
                 If Not retParametro(ii, False) Then
                     Return False
@@ -313,7 +313,7 @@ Partial Public Class Procedura_guidata
         Dim cnt_lettura_tot As Integer = 0
         If Not IsNothing(barra) Then
             ' --- Fase 1: conto
-            For ii = 0 To 76
+            For ii = 0 To Par.NUMERO_PARAMETRI
                 If Parametri(ii).EnableRead Then cnt_lettura_tot += 1
             Next
             ' --- Inizializzo
@@ -322,7 +322,7 @@ Partial Public Class Procedura_guidata
 
 
         ' Stops at the first failed read. Parameters after it keep their previous ValoreLetto.
-        For ii = 0 To 76
+        For ii = 0 To Par.NUMERO_PARAMETRI
             If Parametri(ii).EnableRead Then
                 If Not retParametro(ii, abilita_segnalazione) Then
                     Return False
@@ -357,20 +357,20 @@ Partial Public Class Procedura_guidata
             End If
 
             ' A value with both bits set takes index 0, because bit 1 is tested first.
-            If Parametri(3).ValoreLetto And &H1 Then
-                Parametri(3).ValoreSet = 0
-            ElseIf Parametri(3).ValoreLetto And &H10 Then
-                Parametri(3).ValoreSet = 2
+            If Parametri(Par.outputs_type).ValoreLetto And &H1 Then
+                Parametri(Par.outputs_type).ValoreSet = 0
+            ElseIf Parametri(Par.outputs_type).ValoreLetto And &H10 Then
+                Parametri(Par.outputs_type).ValoreSet = 2
             Else
-                Parametri(3).ValoreSet = 1
+                Parametri(Par.outputs_type).ValoreSet = 1
             End If
 
-            Me.ComboBoxTipoUscita1.SelectedIndex = Parametri(3).ValoreSet
+            Me.ComboBoxTipoUscita1.SelectedIndex = Parametri(Par.outputs_type).ValoreSet
             ImpostaTipoUscita()
 
             ' Only bit 0 of parameter 4 decides whether clipping is enabled. Other bits are
             ' ignored.
-            If CInt(Parametri(4).ValoreLetto) And &H1 Then
+            If CInt(Parametri(Par.tosatore).ValoreLetto) And &H1 Then
                 Me.ComboBox_AbilitazioneTosatura1.SelectedIndex = 1
             Else
                 Me.ComboBox_AbilitazioneTosatura1.SelectedIndex = 0
@@ -378,102 +378,102 @@ Partial Public Class Procedura_guidata
 
             Dim temp As Single
 
-            Me.CmbBoxInputType.SelectedIndex = Parametri(2).ValoreLetto
+            Me.CmbBoxInputType.SelectedIndex = Parametri(Par.type_inp).ValoreLetto
 
             ' The range is widened before Value is set, because NumericUpDown throws when Value
             ' falls outside Minimum..Maximum. A device value beyond the designer limits would
             ' otherwise abort the whole read.
-            temp = Parametri(9).ValoreLetto
+            temp = Parametri(Par.input_start_scale).ValoreLetto
             If temp > Me.nudInizioScala1.Maximum Then Me.nudInizioScala1.Maximum = temp
             If temp < Me.nudInizioScala1.Minimum Then Me.nudInizioScala1.Minimum = temp
             Me.nudInizioScala1.Value = temp
 
-            temp = Parametri(10).ValoreLetto
+            temp = Parametri(Par.input_stop_scale).ValoreLetto
             If temp > Me.nudFineScala1.Maximum Then Me.nudFineScala1.Maximum = temp
             If temp < Me.nudFineScala1.Minimum Then Me.nudFineScala1.Minimum = temp
             Me.nudFineScala1.Value = temp
 
-            Me.ComboBox_ModFunz.SelectedIndex = Parametri(13).ValoreLetto
+            Me.ComboBox_ModFunz.SelectedIndex = Parametri(Par.ModalitaFunzionamento).ValoreLetto
 
-            temp = Parametri(11).ValoreLetto
+            temp = Parametri(Par.output1_start_scale).ValoreLetto
             If temp > Me.NumericUpDown_InizioScalaUscita1.Maximum Then Me.NumericUpDown_InizioScalaUscita1.Maximum = temp
             If temp < Me.NumericUpDown_InizioScalaUscita1.Minimum Then Me.NumericUpDown_InizioScalaUscita1.Minimum = temp
             Me.NumericUpDown_InizioScalaUscita1.Value = temp
 
-            temp = Parametri(12).ValoreLetto
+            temp = Parametri(Par.output1_stop_scale).ValoreLetto
             If temp > Me.NumericUpDown_FineScalaUscita1.Maximum Then Me.NumericUpDown_FineScalaUscita1.Maximum = temp
             If temp < Me.NumericUpDown_FineScalaUscita1.Minimum Then Me.NumericUpDown_FineScalaUscita1.Minimum = temp
             Me.NumericUpDown_FineScalaUscita1.Value = temp
 
 
-            If (Parametri(5).ValoreLetto <> 0) Then
+            If (Parametri(Par.cold_junction).ValoreLetto <> 0) Then
                 Me.ComboBox_ColdJunction.SelectedIndex = 1
             Else
                 Me.ComboBox_ColdJunction.SelectedIndex = 0
             End If
 
-            Me.TrackBar_Filtraggio.Value = Parametri(6).ValoreLetto
+            Me.TrackBar_Filtraggio.Value = Parametri(Par.filter_level).ValoreLetto
 
             ' Value 2 is shown as index 0. ValoreLetto itself is overwritten, so later readers of
             ' parameter 7 see 0, not 2.
-            If Parametri(7).ValoreLetto = 2 Then
-                Parametri(7).ValoreLetto = 0
+            If Parametri(Par.rejection).ValoreLetto = 2 Then
+                Parametri(Par.rejection).ValoreLetto = 0
             End If
-            Me.ComboBox_REIEZIONE_REALE.SelectedIndex = Parametri(7).ValoreLetto
+            Me.ComboBox_REIEZIONE_REALE.SelectedIndex = Parametri(Par.rejection).ValoreLetto
 
-            If (Parametri(8).ValoreLetto <> 0) Then
+            If (Parametri(Par.burn).ValoreLetto <> 0) Then
                 Me.ComboBox_BurnAttivo.SelectedIndex = 1
             Else
                 Me.ComboBox_BurnAttivo.SelectedIndex = 0
             End If
 
-            temp = Parametri(18).ValoreLetto
+            temp = Parametri(Par.tosatore1_sup).ValoreLetto
             If temp > Me.NumericUpDown_Tosatura1Sup.Maximum Then Me.NumericUpDown_Tosatura1Sup.Maximum = temp
             If temp < Me.NumericUpDown_Tosatura1Sup.Minimum Then Me.NumericUpDown_Tosatura1Sup.Minimum = temp
             Me.NumericUpDown_Tosatura1Sup.Value = temp
 
-            temp = Parametri(19).ValoreLetto
+            temp = Parametri(Par.tosatore1_inf).ValoreLetto
             If temp > Me.NumericUpDown_Tosatura1Inf.Maximum Then Me.NumericUpDown_Tosatura1Inf.Maximum = temp
             If temp < Me.NumericUpDown_Tosatura1Inf.Minimum Then Me.NumericUpDown_Tosatura1Inf.Minimum = temp
             Me.NumericUpDown_Tosatura1Inf.Value = temp
 
 
-            temp = Parametri(26).ValoreLetto
+            temp = Parametri(Par.fault_out1).ValoreLetto
             If temp > Me.NumericUpDown_Fault1.Maximum Then Me.NumericUpDown_Fault1.Maximum = temp
             If temp < Me.NumericUpDown_Fault1.Minimum Then Me.NumericUpDown_Fault1.Minimum = temp
             Me.NumericUpDown_Fault1.Value = temp
 
             ' These controls are assigned without widening their range. A read value outside it
             ' throws, and the catch reports the whole receive as failed.
-            Me.NumericUpDown_PeriodoPWMOut.Value = Parametri(28).ValoreLetto
+            Me.NumericUpDown_PeriodoPWMOut.Value = Parametri(Par.periodo_pwm_out).ValoreLetto
 
-            Me.NumericUpDownDurataMinimoON.Value = Parametri(69).ValoreLetto
-            Me.NumericUpDownDurataMinimoOFF.Value = Parametri(70).ValoreLetto
+            Me.NumericUpDownDurataMinimoON.Value = Parametri(Par.durata_min_ON).ValoreLetto
+            Me.NumericUpDownDurataMinimoOFF.Value = Parametri(Par.durata_min_OFF).ValoreLetto
 
-            Me.NumericUpDown_SetSetpoint.Value = Parametri(27).ValoreLetto
+            Me.NumericUpDown_SetSetpoint.Value = Parametri(Par.setpoint_pid).ValoreLetto
 
-            Me.NumericUpDown_SetProporzionale.Value = Parametri(15).ValoreLetto
-            Me.NumericUpDown_SetIntegrale.Value = Parametri(20).ValoreLetto
-            Me.NumericUpDown_SetDerivata.Value = Parametri(21).ValoreLetto
-            Me.NumericUpDown_ResetManuale.Value = Parametri(16).ValoreLetto
+            Me.NumericUpDown_SetProporzionale.Value = Parametri(Par.proporzionale).ValoreLetto
+            Me.NumericUpDown_SetIntegrale.Value = Parametri(Par.integrale).ValoreLetto
+            Me.NumericUpDown_SetDerivata.Value = Parametri(Par.derivata).ValoreLetto
+            Me.NumericUpDown_ResetManuale.Value = Parametri(Par.reset_manuale).ValoreLetto
 
-            Me.ComboBox_AzionePID.SelectedIndex = Parametri(14).ValoreLetto
+            Me.ComboBox_AzionePID.SelectedIndex = Parametri(Par.AzionePID).ValoreLetto
 
-            Me.CheckBoxSlowrateEnable.Checked = Not (Parametri(30).ValoreLetto = 0)
+            Me.CheckBoxSlowrateEnable.Checked = Not (Parametri(Par.abilitazione_slowrate).ValoreLetto = 0)
 
-            Me.NumericUpDownSlowrate.Value = Parametri(29).ValoreLetto
+            Me.NumericUpDownSlowrate.Value = Parametri(Par.slowrate).ValoreLetto
 
             ' The mapping is inverted here: a nonzero register selects index 0.
-            If (Parametri(58).ValoreLetto <> 0) Then
+            If (Parametri(Par.dipswitch).ValoreLetto <> 0) Then
                 Me.cmbMBon.SelectedIndex = 0
             Else
                 Me.cmbMBon.SelectedIndex = 1
             End If
 
-            Me.NumericUpDownModbusNewAddr.Value = Parametri(22).ValoreLetto
-            Me.ComboBoxNewBaud.SelectedIndex = Parametri(24).ValoreLetto
-            Me.ComboBoxNewParity.SelectedIndex = Parametri(23).ValoreLetto
-            Me.NumericUpDownDelay.Value = Parametri(25).ValoreLetto
+            Me.NumericUpDownModbusNewAddr.Value = Parametri(Par.address).ValoreLetto
+            Me.ComboBoxNewBaud.SelectedIndex = Parametri(Par.baudrate).ValoreLetto
+            Me.ComboBoxNewParity.SelectedIndex = Parametri(Par.parity).ValoreLetto
+            Me.NumericUpDownDelay.Value = Parametri(Par.timeout).ValoreLetto
 
 
             Seriale.Serial_Close()

@@ -309,7 +309,7 @@ Partial Public Class Procedura_guidata
             DratefenGroupBox_TipoTosatura1.Enabled = True
         End If
         ' The raw selection index is stored, so the item order defines the value of parameter 4.
-        Parametri(4).ValoreSet = ComboBox_AbilitazioneTosatura1.SelectedIndex
+        Parametri(Par.tosatore).ValoreSet = ComboBox_AbilitazioneTosatura1.SelectedIndex
         ' The limit text depends on the clipping state, so it is rebuilt on every change.
         Aggiorna_LabelLimitiUscita1()
     End Sub
@@ -323,7 +323,7 @@ Partial Public Class Procedura_guidata
     Private Sub ComboBoxTipoUscita1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTipoUscita1.SelectedIndexChanged
         ' The raw index is stored as parameter 3, so the item order must match the output-type
         ' encoding. With no selection this stores -1.
-        Parametri(3).ValoreSet = ComboBoxTipoUscita1.SelectedIndex
+        Parametri(Par.outputs_type).ValoreSet = ComboBoxTipoUscita1.SelectedIndex
         ImpostaTipoUscita()
     End Sub
 
@@ -404,8 +404,8 @@ Partial Public Class Procedura_guidata
     Private Sub TrackBar_Filtraggio_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_Filtraggio.Scroll, TrackBar_Filtraggio.ValueChanged
         ' Handles both Scroll and ValueChanged, so one drag step can run this twice. Writing the
         ' same value again has no further effect.
-        Parametri(6).ValoreSet = TrackBar_Filtraggio.Value
-        Label_Filtraggio.Text = Parametri(6).ValoreSet.ToString
+        Parametri(Par.filter_level).ValoreSet = TrackBar_Filtraggio.Value
+        Label_Filtraggio.Text = Parametri(Par.filter_level).ValoreSet.ToString
     End Sub
 
     ''' <summary>
@@ -417,7 +417,7 @@ Partial Public Class Procedura_guidata
     Private Sub ComboBox_REIEZIONE_REALE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_REIEZIONE_REALE.SelectedIndexChanged
         ' The raw index is stored as parameter 7 and the same index is passed to ImpostaReiezioni,
         ' so both follow the item order.
-        Parametri(7).ValoreSet = ComboBox_REIEZIONE_REALE.SelectedIndex
+        Parametri(Par.rejection).ValoreSet = ComboBox_REIEZIONE_REALE.SelectedIndex
         ImpostaReiezioni(ComboBox_REIEZIONE_REALE.SelectedIndex)
     End Sub
 

@@ -28,7 +28,7 @@ Partial Public Class Procedura_guidata
 #End Region
     'Imposta il parametro passato come argomento
     'Se Dim_Parametri_inizializzato=false allora la sub esegue l'inizializzazione del vettore 'Parametri' (array di tipi tipo_parametro)
-    Public Sub initParametro(ByVal indice As Integer, ByVal Indirizzo As Integer, Optional ByVal Formato As Integer = 2, _
+    Public Sub initParametro(ByVal indice As Integer, ByVal Indirizzo As Integer, Optional ByVal Formato As Integer = _UNSIGNED_SHORT_, _
                              Optional ByVal Divisore As Single = 1, Optional ByVal EnableRead As Boolean = False, _
                              Optional ByVal EnableWrite As Boolean = False, Optional ByVal EnableTestCfg As Boolean = False, _
                              Optional ByVal ValoreLetto As Single = 0, Optional ByVal ValoreSet As Single = 0, Optional ByVal KeyFile As String = "", Optional ByVal Mul10File As Integer = 0)
@@ -39,15 +39,15 @@ Partial Public Class Procedura_guidata
         ' Indirizzo = -1. Setting Dim_Parametri_inizializzato back to False makes the next call
         ' clear the whole table again.
         If Dim_Parametri_inizializzato = False Then
-            ReDim Parametri(76)
-            For k = 0 To 76
+            ReDim Parametri(Par.NUMERO_PARAMETRI)
+            For k = 0 To Par.NUMERO_PARAMETRI
                 Parametri(k).Indirizzo = -1
             Next
             Dim_Parametri_inizializzato = True
         End If
 
         ' An indice above 76 is ignored without an error; a negative one throws.
-        If (indice <= 76) Then
+        If (indice <= Par.NUMERO_PARAMETRI) Then
             p.Indirizzo = Indirizzo
             p.Divisore = Divisore
             p.Formato = Formato
@@ -69,76 +69,76 @@ Partial Public Class Procedura_guidata
     ''' step the address by two, so each one spans a register pair.
     ''' </summary>
     Public Sub initDevice()
-        initParametro(0, 40001, 0, 1, False, False, False)
-        initParametro(1, 40002, 2, 1, False, False, False)
-        initParametro(2, 40003, 2, 1, True, True, False, , , "INPUT TYPE") 'Indirizzo input type
-        initParametro(3, 40004, 0, 1, True, True, False, , , "OUTPUT1 TYPE") 'Indirizzo output1 type
-        initParametro(4, 40004, 1, 1, True, True, False, , , "OUTPUT1 BOUNDING") 'Indirizzo output bounding
-        initParametro(5, 40005, 0, 1, True, True, False, , , "COLD JUNCTION COMPENSATION") 'Indirizzo cold junction comp.
-        initParametro(6, 40005, 1, 1, True, True, False, , , "FILTERING") 'Indirizzo filtering
-        initParametro(7, 40006, 0, 1, True, True, False, , , "REJECTION") 'Indirizzo rejection
-        initParametro(8, 40006, 1, 1, True, True, False, , , "BURN ENABLE") 'Indirizzo burn enable
-        initParametro(13, 40007, 0, 1, True, True, False, , , "MODALITY") 'Indirizzo modality
-        initParametro(14, 40007, 1, 1, True, True, True, , , "PID ACTION") 'Indirizzo PID action
-        initParametro(9, 40008, 5, 1, True, True, False, , , "INPUT MEASURE START SCALE", 3) 'Indirizzo input measure  scale start
-        initParametro(10, 40010, 5, 1, True, True, False, , , "INPUT MEASURE END SCALE", 3) 'Indirizzo input measure  scale end
-        initParametro(11, 40012, 5, 1, True, True, False, , , "OUTPUT1 MEASURE START SCALE", 3) 'Indirizzo output1 measure scale start
-        initParametro(12, 40014, 5, 1, True, True, False, , , "OUTPUT1 MEASURE END SCALE", 3) 'Indirizzo output1 measure scale end
-        initParametro(18, 40016, 5, 1, True, True, False, , , "OUTPUT1 SUPERIOR BOUND", 3) 'Indirizzo output1 superior bound
-        initParametro(19, 40018, 5, 1, True, True, False, , , "OUTPUT1 INFERIOR BOUND", 3) 'Indirizzo output1 inferior bound
-        initParametro(26, 40020, 5, 1, True, True, False, , , "FAULT OUTPUT1", 3) 'Indirizzo fault output1
-        initParametro(27, 40022, 5, 1, True, True, False, , , "PID SETPOINT", 2) 'Indirizzo PID setpoint
-        initParametro(16, 40024, 2, 100, True, True, False, , , "MANUAL STARTUP", 2) 'Indirizzo manual startup
-        initParametro(15, 40025, 2, 1, True, True, False, , , "PROPORTIONAL GAIN") 'Indirizzo proportional gain
-        initParametro(20, 40026, 2, 10, True, True, False, , , "INTEGRAL TIME", 1) 'Indirizzo integral time
-        initParametro(21, 40027, 2, 10, True, True, False, , , "DERIVATE TIME", 1) 'Indirizzo derivate time
-        initParametro(28, 40028, 2, 10, True, True, False, , , "PWM OUT PERIOD", 1) 'Indirizzo PWM output period
-        initParametro(69, 40029, 2, 10, True, True, False, , , "MINIMUM TIME HIGH PULSE", 1) 'Indirizzo minimum time high pulse
-        initParametro(70, 40030, 2, 10, True, True, False, , , "MINIMUM TIME LOW PULSE", 1) 'Indirizzo minimum time low pulse
-        initParametro(30, 40031, 1, 1, True, True, False, , , "SLOWRATE ENABLE") 'Indirizzo slowrate enable
-        initParametro(29, 40032, 2, 1, True, True, False, , , "SLOWRATE") 'Indirizzo slowrate
-        initParametro(22, 40033, 0, 1, True, True, False, , , "MODBUS ADDRESS") 'Indirizzo modbus address
-        initParametro(23, 40033, 1, 1, True, True, False, , , "MODBUS PARITY") 'Indirizzo modbus parity
-        initParametro(24, 40034, 0, 1, True, True, False, , , "MODBUS BAUDRATE") 'Indirizzo modbus velocity
-        initParametro(25, 40034, 1, 1, True, True, False, , , "MODBUS DELAY") 'Indirizzo modbus delay
-        initParametro(35, 40068, 2, 1, False, False)
-        initParametro(36, 40069, 2, 1, False, False, True)
-        initParametro(37, 40070, 2, 1, False, False)
-        initParametro(38, 40071, 2, 1, False, False)
-        initParametro(39, 40072, 2, 1, False, False)
-        initParametro(40, 40073, 2, 1, False, False)
-        initParametro(41, 40074, 2, 1, False, False)
-        initParametro(42, 40075, 2, 1, False, False)
-        initParametro(43, 40076, 2, 1, False, False)
-        initParametro(44, 40077, 2, 1, False, False)
-        initParametro(45, 40078, 2, 1, False, False)
-        initParametro(46, 40079, 5, 1, False, False)
-        initParametro(47, 40081, 5, 1, False, False)
-        initParametro(48, 40083, 5, 1, False, False)
-        initParametro(49, 40085, 5, 1, False, False)
-        initParametro(50, 40087, 5, 1, False, False)
-        initParametro(51, 40089, 5, 1, False, False)
-        initParametro(52, 40091, 5, 1, False, False)
-        initParametro(53, 40093, 5, 1, False, False)
-        initParametro(54, 40095, 5, 1, False, False)
-        initParametro(55, 40097, 5, 1, False, False)
-        initParametro(56, 40099, 5, 1, False, False)
-        initParametro(57, 40101, 5, 1, False, False)
-        initParametro(63, 40103, 5, 1, False, False, True)
-        initParametro(68, 40105, 5, 1, False, False, True)
-        initParametro(62, 40107, 2, 100, False, False, False)
-        initParametro(74, 40108, 2, 1, False, False, False)
-        initParametro(75, 40109, 2, 1, False, False, False)
-        initParametro(64, 40110, 5, 0.01, False, False, True)
-        initParametro(65, 40112, 5, 0.01, False, False, False)
-        initParametro(66, 40114, 5, 0.01, False, False, False)
-        initParametro(67, 40116, 5, 0.01, False, False, True)
-        initParametro(58, 40118, 2, 1, True, False, False, , , "MODBUS PARAMETERS")
-        initParametro(73, 40119, 5, 1, False, False, False)
-        initParametro(72, 40121, 5, 1, False, False, False)
-        initParametro(71, 40123, 5, 1, False, False, False)
-        initParametro(59, 40125, 2, 1, False, False, False)
-        initParametro(60, 40126, 2, 1, False, False, False)
+        initParametro(Par.machine_id, 40001, _BYTE_ALTO_, 1, False, False, False)
+        initParametro(Par.fw_rel, 40002, _UNSIGNED_SHORT_, 1, False, False, False)
+        initParametro(Par.type_inp, 40003, _UNSIGNED_SHORT_, 1, True, True, False, , , "INPUT TYPE") 'Indirizzo input type
+        initParametro(Par.outputs_type, 40004, _BYTE_ALTO_, 1, True, True, False, , , "OUTPUT1 TYPE") 'Indirizzo output1 type
+        initParametro(Par.tosatore, 40004, _BYTE_BASSO_, 1, True, True, False, , , "OUTPUT1 BOUNDING") 'Indirizzo output bounding
+        initParametro(Par.cold_junction, 40005, _BYTE_ALTO_, 1, True, True, False, , , "COLD JUNCTION COMPENSATION") 'Indirizzo cold junction comp.
+        initParametro(Par.filter_level, 40005, _BYTE_BASSO_, 1, True, True, False, , , "FILTERING") 'Indirizzo filtering
+        initParametro(Par.rejection, 40006, _BYTE_ALTO_, 1, True, True, False, , , "REJECTION") 'Indirizzo rejection
+        initParametro(Par.burn, 40006, _BYTE_BASSO_, 1, True, True, False, , , "BURN ENABLE") 'Indirizzo burn enable
+        initParametro(Par.ModalitaFunzionamento, 40007, _BYTE_ALTO_, 1, True, True, False, , , "MODALITY") 'Indirizzo modality
+        initParametro(Par.AzionePID, 40007, _BYTE_BASSO_, 1, True, True, True, , , "PID ACTION") 'Indirizzo PID action
+        initParametro(Par.input_start_scale, 40008, _FLOAT_, 1, True, True, False, , , "INPUT MEASURE START SCALE", 3) 'Indirizzo input measure  scale start
+        initParametro(Par.input_stop_scale, 40010, _FLOAT_, 1, True, True, False, , , "INPUT MEASURE END SCALE", 3) 'Indirizzo input measure  scale end
+        initParametro(Par.output1_start_scale, 40012, _FLOAT_, 1, True, True, False, , , "OUTPUT1 MEASURE START SCALE", 3) 'Indirizzo output1 measure scale start
+        initParametro(Par.output1_stop_scale, 40014, _FLOAT_, 1, True, True, False, , , "OUTPUT1 MEASURE END SCALE", 3) 'Indirizzo output1 measure scale end
+        initParametro(Par.tosatore1_sup, 40016, _FLOAT_, 1, True, True, False, , , "OUTPUT1 SUPERIOR BOUND", 3) 'Indirizzo output1 superior bound
+        initParametro(Par.tosatore1_inf, 40018, _FLOAT_, 1, True, True, False, , , "OUTPUT1 INFERIOR BOUND", 3) 'Indirizzo output1 inferior bound
+        initParametro(Par.fault_out1, 40020, _FLOAT_, 1, True, True, False, , , "FAULT OUTPUT1", 3) 'Indirizzo fault output1
+        initParametro(Par.setpoint_pid, 40022, _FLOAT_, 1, True, True, False, , , "PID SETPOINT", 2) 'Indirizzo PID setpoint
+        initParametro(Par.reset_manuale, 40024, _UNSIGNED_SHORT_, 100, True, True, False, , , "MANUAL STARTUP", 2) 'Indirizzo manual startup
+        initParametro(Par.proporzionale, 40025, _UNSIGNED_SHORT_, 1, True, True, False, , , "PROPORTIONAL GAIN") 'Indirizzo proportional gain
+        initParametro(Par.integrale, 40026, _UNSIGNED_SHORT_, 10, True, True, False, , , "INTEGRAL TIME", 1) 'Indirizzo integral time
+        initParametro(Par.derivata, 40027, _UNSIGNED_SHORT_, 10, True, True, False, , , "DERIVATE TIME", 1) 'Indirizzo derivate time
+        initParametro(Par.periodo_pwm_out, 40028, _UNSIGNED_SHORT_, 10, True, True, False, , , "PWM OUT PERIOD", 1) 'Indirizzo PWM output period
+        initParametro(Par.durata_min_ON, 40029, _UNSIGNED_SHORT_, 10, True, True, False, , , "MINIMUM TIME HIGH PULSE", 1) 'Indirizzo minimum time high pulse
+        initParametro(Par.durata_min_OFF, 40030, _UNSIGNED_SHORT_, 10, True, True, False, , , "MINIMUM TIME LOW PULSE", 1) 'Indirizzo minimum time low pulse
+        initParametro(Par.abilitazione_slowrate, 40031, _BYTE_BASSO_, 1, True, True, False, , , "SLOWRATE ENABLE") 'Indirizzo slowrate enable
+        initParametro(Par.slowrate, 40032, _UNSIGNED_SHORT_, 1, True, True, False, , , "SLOWRATE") 'Indirizzo slowrate
+        initParametro(Par.address, 40033, _BYTE_ALTO_, 1, True, True, False, , , "MODBUS ADDRESS") 'Indirizzo modbus address
+        initParametro(Par.parity, 40033, _BYTE_BASSO_, 1, True, True, False, , , "MODBUS PARITY") 'Indirizzo modbus parity
+        initParametro(Par.baudrate, 40034, _BYTE_ALTO_, 1, True, True, False, , , "MODBUS BAUDRATE") 'Indirizzo modbus velocity
+        initParametro(Par.timeout, 40034, _BYTE_BASSO_, 1, True, True, False, , , "MODBUS DELAY") 'Indirizzo modbus delay
+        initParametro(Par.command, 40068, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.stato, 40069, _UNSIGNED_SHORT_, 1, False, False, True)
+        initParametro(Par.in_i, 40070, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.ntc, 40071, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.rtd, 40072, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.in_tc, 40073, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.rtd_exc, 40074, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.rtd_v, 40075, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.in_ref, 40076, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.in_gnd, 40077, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.pwm1_val, 40078, _UNSIGNED_SHORT_, 1, False, False)
+        initParametro(Par.cj_mv, 40079, _FLOAT_, 1, False, False)
+        initParametro(Par.tc_mv_nc, 40081, _FLOAT_, 1, False, False)
+        initParametro(Par.tc_mv_c, 40083, _FLOAT_, 1, False, False)
+        initParametro(Par.tc_val, 40085, _FLOAT_, 1, False, False)
+        initParametro(Par.rx_rtd, 40087, _FLOAT_, 1, False, False)
+        initParametro(Par.rtd_val, 40089, _FLOAT_, 1, False, False)
+        initParametro(Par.ua_val, 40091, _FLOAT_, 1, False, False)
+        initParametro(Par.mv_val, 40093, _FLOAT_, 1, False, False)
+        initParametro(Par.rx_filo1, 40095, _FLOAT_, 1, False, False)
+        initParametro(Par.rx_filo2, 40097, _FLOAT_, 1, False, False)
+        initParametro(Par.ratio_val, 40099, _FLOAT_, 1, False, False)
+        initParametro(Par.mv_ntc, 40101, _FLOAT_, 1, False, False)
+        initParametro(Par.process_value, 40103, _FLOAT_, 1, False, False, True)
+        initParametro(Par.out_val, 40105, _FLOAT_, 1, False, False, True)
+        initParametro(Par.valore_manuale, 40107, _UNSIGNED_SHORT_, 100, False, False, False)
+        initParametro(Par.process_value_int, 40108, _UNSIGNED_SHORT_, 1, False, False, False)
+        initParametro(Par.out_val_int, 40109, _UNSIGNED_SHORT_, 1, False, False, False)
+        initParametro(Par.percentuale_ingresso, 40110, _FLOAT_, 0.01, False, False, True)
+        initParametro(Par.out_pid, 40112, _FLOAT_, 0.01, False, False, False)
+        initParametro(Par.out_fault, 40114, _FLOAT_, 0.01, False, False, False)
+        initParametro(Par.percentuale_out, 40116, _FLOAT_, 0.01, False, False, True)
+        initParametro(Par.dipswitch, 40118, _UNSIGNED_SHORT_, 1, True, False, False, , , "MODBUS PARAMETERS")
+        initParametro(Par.Kp, 40119, _FLOAT_, 1, False, False, False)
+        initParametro(Par.Ki, 40121, _FLOAT_, 1, False, False, False)
+        initParametro(Par.Kd, 40123, _FLOAT_, 1, False, False, False)
+        initParametro(Par.pwmMin, 40125, _UNSIGNED_SHORT_, 1, False, False, False)
+        initParametro(Par.pwmMax, 40126, _UNSIGNED_SHORT_, 1, False, False, False)
     End Sub
 
 #Region "funzioniDiVisualizzazione"
