@@ -176,9 +176,9 @@ Partial Public Class Procedura_guidata
                 Seriale.Serial_Close()
             End If
 
-            Me.Modbus.Modbus_setSerial(Seriale)
-            Me.Modbus.nRetry = 3
-            Me.Modbus.Timeout = Timeout
+            Modbus.Modbus_setSerial(Seriale)
+            Modbus.nRetry = 3
+            Modbus.Timeout = Timeout
 
             ' --- Inizializzo vettori
             Dim RegsData(4) As Integer
@@ -347,9 +347,9 @@ Partial Public Class Procedura_guidata
             'Controlla se la seriale è chiusa
             If Seriale.Serial_isOpen() Then Seriale.Serial_Close()
 
-            Me.Modbus.Modbus_setSerial(Seriale)
-            Me.Modbus.nRetry = 3
-            Me.Modbus.Timeout = Timeout
+            Modbus.Modbus_setSerial(Seriale)
+            Modbus.nRetry = 3
+            Modbus.Timeout = Timeout
             ' --- Lettura ---
             If Not readDevice(False, pBarTemp) Then
                 rcvModbusError(Nothing)
