@@ -22,7 +22,7 @@ Partial Public Class Procedura_guidata
         ' voltage and percent, 3 to 10 thermocouples, 11 to 22 resistance thermometers and 23
         ' millivolt. A code outside 0 to 23 matches no branch, so the unit and labels keep what
         ' the previous call set, while the PID labels and the parameter update below still run.
-        If (type_inp = 0) Then
+        If (type_inp = TipoIngresso.CORRENTE) Then
             UnitaMisura_Ingresso = "mA"
             Label_MisuraScalata1.Text = My.Resources.CorrenteMisurata
             ' Labels 2 to 4 are cleared rather than left alone, so captions from a previously
@@ -47,7 +47,7 @@ Partial Public Class Procedura_guidata
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 20)
 
-        ElseIf (type_inp = 1) Then
+        ElseIf (type_inp = TipoIngresso.TENSIONE) Then
             UnitaMisura_Ingresso = "V"
             Label_MisuraScalata1.Text = My.Resources.TensioneMisurata
             Label_MisuraScalata2.Text = ""
@@ -63,7 +63,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 10)
-        ElseIf (type_inp = 2) Then
+        ElseIf (type_inp = TipoIngresso.POTENZIOMETRO) Then
             UnitaMisura_Ingresso = "%"
             Label_MisuraScalata1.Text = My.Resources.Percentuale
             Label_MisuraScalata2.Text = ""
@@ -79,7 +79,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 100)
-        ElseIf (type_inp = 3) Then
+        ElseIf (type_inp = TipoIngresso.TC_J) Then
             ' Thermocouple branches leave ComboBox_ColdJunction.SelectedIndex as it is, so the
             ' cold-junction choice carries over when switching between thermocouple types. All
             ' four fields are shown: temperature plus compensated, uncompensated and cold-junction
@@ -98,7 +98,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -210, 1200)
-        ElseIf (type_inp = 4) Then
+        ElseIf (type_inp = TipoIngresso.TC_K) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC K)"
@@ -114,7 +114,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1372)
-        ElseIf (type_inp = 5) Then
+        ElseIf (type_inp = TipoIngresso.TC_R) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC R)"
@@ -130,7 +130,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -50, 1768)
-        ElseIf (type_inp = 6) Then
+        ElseIf (type_inp = TipoIngresso.TC_S) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC S)"
@@ -147,7 +147,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -50, 1768)
-        ElseIf (type_inp = 7) Then
+        ElseIf (type_inp = TipoIngresso.TC_T) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC T)"
@@ -163,7 +163,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 400)
-        ElseIf (type_inp = 8) Then
+        ElseIf (type_inp = TipoIngresso.TC_B) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC B)"
@@ -180,7 +180,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 1820)
-        ElseIf (type_inp = 9) Then
+        ElseIf (type_inp = TipoIngresso.TC_E) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC E)"
@@ -196,7 +196,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1000)
-        ElseIf (type_inp = 10) Then
+        ElseIf (type_inp = TipoIngresso.TC_N) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(TC N)"
@@ -212,7 +212,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1300)
-        ElseIf (type_inp = 11) Then
+        ElseIf (type_inp = TipoIngresso.PT100_2) Then
             ' Each resistance sensor has three consecutive codes that differ only in how many
             ' resistance fields are shown. Here 11 shows the resistance alone, 12 adds
             ' ResistenzaFilo1 and 13 adds ResistenzaFilo2 as well. The same pattern repeats for NI
@@ -232,7 +232,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 12) Then
+        ElseIf (type_inp = TipoIngresso.PT100_3) Then
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 100)"
             Label_MisuraScalata2.Text = My.Resources.Resistenza
@@ -249,7 +249,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 13) Then
+        ElseIf (type_inp = TipoIngresso.PT100_4) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 100)"
@@ -265,7 +265,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 14) Then
+        ElseIf (type_inp = TipoIngresso.NI100_2) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(NI 100)"
@@ -281,7 +281,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -60, 250)
-        ElseIf (type_inp = 15) Then
+        ElseIf (type_inp = TipoIngresso.NI100_3) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(NI 100)"
@@ -297,7 +297,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -60, 250)
-        ElseIf (type_inp = 16) Then
+        ElseIf (type_inp = TipoIngresso.NI100_4) Then
 
 
             UnitaMisura_Ingresso = "°C"
@@ -314,7 +314,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -60, 250)
-        ElseIf (type_inp = 17) Then
+        ElseIf (type_inp = TipoIngresso.PT500_2) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 500)"
@@ -330,7 +330,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 18) Then
+        ElseIf (type_inp = TipoIngresso.PT500_3) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 500)"
@@ -346,7 +346,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 19) Then
+        ElseIf (type_inp = TipoIngresso.PT500_4) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 500)"
@@ -362,7 +362,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 20) Then
+        ElseIf (type_inp = TipoIngresso.PT1000_2) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 1000)"
@@ -378,7 +378,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 21) Then
+        ElseIf (type_inp = TipoIngresso.PT1000_3) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 1000)"
@@ -394,7 +394,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 22) Then
+        ElseIf (type_inp = TipoIngresso.PT1000_4) Then
 
             UnitaMisura_Ingresso = "°C"
             Label_MisuraScalata1.Text = My.Resources.Temperatura + "(PT 1000)"
@@ -410,7 +410,7 @@ Partial Public Class Procedura_guidata
 
 
             Call ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-        ElseIf (type_inp = 23) Then
+        ElseIf (type_inp = TipoIngresso.MILLIVOLTMETRO) Then
 
             ' The millivolt range is the only linear one that starts below zero, -10 to 80.
             UnitaMisura_Ingresso = "mV"

@@ -652,9 +652,9 @@ Partial Public Class Procedura_guidata
 
         ' The Select uses ValoreSet of parameter 2, not ValoreLetto.
         Select Case Parametri(Par.type_inp).ValoreSet
-            Case 0, 1, 2
+            Case TipoIngresso.CORRENTE, TipoIngresso.TENSIONE, TipoIngresso.POTENZIOMETRO
                 ' ntc
-            Case 3 To 10
+            Case TipoIngresso.TC_J To TipoIngresso.TC_N
                 ' TC
                 If retParametro(Par.tc_mv_nc, True) = False Then
                     ' A failed read returns False before the flag is cleared and the slow timer
@@ -674,14 +674,14 @@ Partial Public Class Procedura_guidata
                 Else
                     tbMisuraScalata4.Text = Parametri(Par.cj_mv).ValoreLetto.ToString(stringa_misura) + " mV"
                 End If
-            Case 11, 14, 17, 20
+            Case TipoIngresso.PT100_2, TipoIngresso.NI100_2, TipoIngresso.PT500_2, TipoIngresso.PT1000_2
                 ' Pt100 2 fili
                 If retParametro(Par.rx_rtd, True) = False Then
                     Return False
                 Else
                     tbMisuraScalata2.Text = Parametri(Par.rx_rtd).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
-            Case 12, 15, 18, 21
+            Case TipoIngresso.PT100_3, TipoIngresso.NI100_3, TipoIngresso.PT500_3, TipoIngresso.PT1000_3
                 ' Pt100 3 fili
                 If retParametro(Par.rx_rtd, True) = False Then
                     Return False
@@ -694,7 +694,7 @@ Partial Public Class Procedura_guidata
                 Else
                     tbMisuraScalata3.Text = Parametri(Par.rx_filo1).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
-            Case 13, 16, 19, 22
+            Case TipoIngresso.PT100_4, TipoIngresso.NI100_4, TipoIngresso.PT500_4, TipoIngresso.PT1000_4
                 ' Pt100 4 fili
                 If retParametro(Par.rx_rtd, True) = False Then
                     Return False
@@ -713,7 +713,7 @@ Partial Public Class Procedura_guidata
                 Else
                     tbMisuraScalata4.Text = Parametri(Par.rx_filo2).ValoreLetto.ToString(stringa_misura) + " ohm"
                 End If
-            Case 23
+            Case TipoIngresso.MILLIVOLTMETRO
                 ' Sensore di pressione
 
             Case Else

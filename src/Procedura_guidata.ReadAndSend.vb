@@ -231,9 +231,9 @@ Partial Public Class Procedura_guidata
 
     Public Function getMoltiplicatore() As Integer
         ' No selection (-1) also falls here and returns 3.
-        If Me.CmbBoxInputType.SelectedIndex < 2 Then
+        If Me.CmbBoxInputType.SelectedIndex < TipoIngresso.POTENZIOMETRO Then
             Return 3
-        ElseIf Me.CmbBoxInputType.SelectedIndex > 2 Then
+        ElseIf Me.CmbBoxInputType.SelectedIndex > TipoIngresso.POTENZIOMETRO Then
             Return 1
         Else
             Return 2

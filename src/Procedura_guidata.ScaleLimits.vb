@@ -19,75 +19,63 @@ Partial Public Class Procedura_guidata
             ' Index 0 is mA, 1 is V, 2 is %, 3-10 are thermocouples and 11-22 are resistive
             ' sensors in groups of three. Any other index, including -1 with no selection, falls
             ' to the -10..80 mV range. The item order must match ImponiLabelScaleIngresso.
-            If (CmbBoxInputType.SelectedIndex = 0) Then
+            If (CmbBoxInputType.SelectedIndex = TipoIngresso.CORRENTE) Then
                 ' applica limiti 0..20
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, 0, 20)
                 ' Start and end of scale get the same range, so start greater than end is not
                 ' prevented here.
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 20)
-            ElseIf (CmbBoxInputType.SelectedIndex = 1) Then
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TENSIONE) Then
                 ' applica limiti 0..10
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, 0, 10)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 10)
 
-            ElseIf (CmbBoxInputType.SelectedIndex = 2) Then
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.POTENZIOMETRO) Then
                 ' applica limiti 0..100
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, 0, 100)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 100)
 
-            ElseIf (CmbBoxInputType.SelectedIndex = 3) Then
-                'TC J
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_J) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -210, 1200)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -210, 1200)
 
-            ElseIf (CmbBoxInputType.SelectedIndex = 4) Then
-                'TC K
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_K) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -200, 1372)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1372)
 
-            ElseIf (CmbBoxInputType.SelectedIndex = 5) Then
-                'TC S
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_R) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -50, 1768)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -50, 1768)
 
-            ElseIf (CmbBoxInputType.SelectedIndex = 6) Then
-                'TC R
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_S) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -50, 1768)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -50, 1768)
-            ElseIf (CmbBoxInputType.SelectedIndex = 7) Then
-                'TC T
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_T) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -200, 400)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 400)
-            ElseIf (CmbBoxInputType.SelectedIndex = 8) Then
-                'TC B
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_B) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, 0, 1820)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, 0, 1820)
-            ElseIf (CmbBoxInputType.SelectedIndex = 9) Then
-                'TC E
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_E) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -200, 1000)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1000)
-            ElseIf (CmbBoxInputType.SelectedIndex = 10) Then
-                'TC N
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_N) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -200, 1300)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 1300)
-            ElseIf (CmbBoxInputType.SelectedIndex = 11 Or CmbBoxInputType.SelectedIndex = 12 Or CmbBoxInputType.SelectedIndex = 13) Then
-                'PT100
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.PT100_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT100_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT100_4) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -200, 650)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
 
-            ElseIf (CmbBoxInputType.SelectedIndex = 14 Or CmbBoxInputType.SelectedIndex = 15 Or CmbBoxInputType.SelectedIndex = 16) Then
-                'PT1000
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.NI100_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.NI100_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.NI100_4) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -60, 250)
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -60, 250)
-            ElseIf (CmbBoxInputType.SelectedIndex = 17 Or CmbBoxInputType.SelectedIndex = 18 Or CmbBoxInputType.SelectedIndex = 19) Then
-                'RES 375 0 0.8
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.PT500_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT500_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT500_4) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -200, 650)
-                ' The generic resistance group uses the same -200..650 range as PT100.
+                ' Pt500 uses the same -200..650 range as PT100.
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
-            ElseIf (CmbBoxInputType.SelectedIndex = 20 Or CmbBoxInputType.SelectedIndex = 21 Or CmbBoxInputType.SelectedIndex = 22) Then
-                'GROUND REF
+            ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.PT1000_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT1000_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT1000_4) Then
                 ImponiLimiti(nudInizioScala1.Value, nudInizioScala1.Minimum, nudInizioScala1.Maximum, -200, 650)
-                ' The ground-reference group also uses the PT100 range.
+                ' Pt1000 also uses the PT100 range.
                 ImponiLimiti(nudFineScala1.Value, nudFineScala1.Minimum, nudFineScala1.Maximum, -200, 650)
             Else
                 ' applica limiti -10..80 mV
@@ -195,55 +183,43 @@ Partial Public Class Procedura_guidata
     Private Sub ImponiLabelScaleIngresso()
         ' Units must stay in step with the index ranges in AggiornaInizioFineScalaIngresso.
         ' Indices 3-22 are all °C, and any other index, including -1, is mV.
-        If (CmbBoxInputType.SelectedIndex = 0) Then
+        If (CmbBoxInputType.SelectedIndex = TipoIngresso.CORRENTE) Then
             ' imposta label in mA
 
             AggiornaLabelScaleIngresso("mA")
-        ElseIf (CmbBoxInputType.SelectedIndex = 1) Then
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TENSIONE) Then
 
             ' imposta label in V
             AggiornaLabelScaleIngresso("V")
-        ElseIf (CmbBoxInputType.SelectedIndex = 2) Then
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.POTENZIOMETRO) Then
 
             ' imposta label in %
             AggiornaLabelScaleIngresso("%")
-        ElseIf (CmbBoxInputType.SelectedIndex = 3) Then
-            'TC J
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_J) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 4) Then
-            'TC K
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_K) Then
             AggiornaLabelScaleIngresso("°C")
 
-        ElseIf (CmbBoxInputType.SelectedIndex = 5) Then
-            'TC S
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_R) Then
             AggiornaLabelScaleIngresso("°C")
 
-        ElseIf (CmbBoxInputType.SelectedIndex = 6) Then
-            'TC R
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_S) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 7) Then
-            'TC T
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_T) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 8) Then
-            'TC B
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_B) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 9) Then
-            'TC E
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_E) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 10) Then
-            'TC N
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.TC_N) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 11 Or CmbBoxInputType.SelectedIndex = 12 Or CmbBoxInputType.SelectedIndex = 13) Then
-            'PT100
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.PT100_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT100_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT100_4) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 14 Or CmbBoxInputType.SelectedIndex = 15 Or CmbBoxInputType.SelectedIndex = 16) Then
-            'PT1000
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.NI100_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.NI100_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.NI100_4) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 17 Or CmbBoxInputType.SelectedIndex = 18 Or CmbBoxInputType.SelectedIndex = 19) Then
-            'RES GENERIC
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.PT500_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT500_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT500_4) Then
             AggiornaLabelScaleIngresso("°C")
-        ElseIf (CmbBoxInputType.SelectedIndex = 20 Or CmbBoxInputType.SelectedIndex = 21 Or CmbBoxInputType.SelectedIndex = 22) Then
-            'RES GROUND SENSE
+        ElseIf (CmbBoxInputType.SelectedIndex = TipoIngresso.PT1000_2 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT1000_3 Or CmbBoxInputType.SelectedIndex = TipoIngresso.PT1000_4) Then
             AggiornaLabelScaleIngresso("°C")
         Else
 
