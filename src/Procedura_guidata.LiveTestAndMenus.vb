@@ -428,7 +428,7 @@ Partial Public Class Procedura_guidata
     ''' All four timers stop and the graph closes before returning to state 1, so no tick keeps
     ''' polling the device or drawing.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonHome.Click
         Timer_TestConfigurazione.Stop()
         TimerAggiornamentiLentiTestCfg.Stop()
         Timer_RicercaAutomatica.Stop()
