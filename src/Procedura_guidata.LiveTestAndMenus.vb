@@ -282,13 +282,13 @@ Partial Public Class Procedura_guidata
                         Grafico.DataIniziale = Now()
                         Grafico.TempoPassato = 0
                     End If
-                    AggiungiCampionamentoLinea(Grafico.curva1, CSng(Parametri(Par.percentuale_out).ValoreLetto))
-                    AggiungiCampionamentoLinea(Grafico.curva2, CSng(Parametri(Par.percentuale_ingresso).ValoreLetto))
-                    AggiungiCampionamentoLinea(Grafico.curva3, CSng(SetpointPidTestCfg))
+                    AggiungiCampionamentoLinea(Grafico.curva1, Parametri(Par.percentuale_out).ValoreLetto)
+                    AggiungiCampionamentoLinea(Grafico.curva2, Parametri(Par.percentuale_ingresso).ValoreLetto)
+                    AggiungiCampionamentoLinea(Grafico.curva3, SetpointPidTestCfg)
                     ' Curve 4 gets samples only while the output is digital, since
                     ' ValoreFondoScalaUscitaAttualeConv is set only in that case.
                     If retStatoDigitalOut() = True Then
-                        AggiungiCampionamentoLinea(Grafico.curva4, CSng(ValoreFondoScalaUscitaAttualeConv))
+                        AggiungiCampionamentoLinea(Grafico.curva4, ValoreFondoScalaUscitaAttualeConv)
                     End If
                     Grafico.Trend.ZedGraph_Trend.AxisChange()
                     Grafico.Trend.ZedGraph_Trend.Refresh()
