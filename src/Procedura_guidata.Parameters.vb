@@ -95,8 +95,6 @@ Partial Public Class Procedura_guidata
     Public Function setParametro(ByVal indice As Integer, Optional ByVal valore As Object = Nothing) As Boolean
         Dim retValue(2) As Integer
         Dim retValue_c(1) As Integer
-        Dim MyLongRegister As Integer
-        Dim MyShortRegister As Integer
 
         If Not Dim_Parametri_inizializzato Then
             visualizzaMsg("La struttura parametri non è inizializzata")
@@ -132,10 +130,8 @@ Partial Public Class Procedura_guidata
             'Ora modifico il parametro e lo scrivo
             If Parametri(indice).Formato = _LONG_ Then
                 'LONG
-                MyLongRegister = CInt(valore \ 65536)
-                retValue(0) = MyLongRegister
-                MyShortRegister = CInt(valore And 65535)
-                retValue(1) = MyShortRegister
+                retValue(0) = CInt(valore \ 65536)
+                retValue(1) = CInt(valore And 65535)
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 2, retValue)
             ElseIf Parametri(indice).Formato = _FLOAT_ Then
                 'FLOAT
@@ -143,13 +139,11 @@ Partial Public Class Procedura_guidata
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 2, retValue)
             ElseIf Parametri(indice).Formato = _SIGNED_SHORT_ Then
                 'INT16
-                MyShortRegister = CInt(valore)
-                retValue(0) = MyShortRegister
+                retValue(0) = CInt(valore)
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 1, retValue)
             ElseIf Parametri(indice).Formato = _UNSIGNED_SHORT_ Then
                 'UINT16
-                MyShortRegister = CInt(valore)
-                retValue(0) = MyShortRegister
+                retValue(0) = CInt(valore)
                 Modbus.Write_Multiple_Register(Registro(Parametri(indice).Indirizzo), 1, retValue)
             ElseIf Parametri(indice).Formato = _BYTE_BASSO_ Then
                 'UINT8(byte low)
