@@ -30,7 +30,7 @@ Public Class DratefenDipswitch
         ' never drawn.
         valore = val
 
-        Dim mask1 As Int32
+        Dim i As Int32
         Dim mask As Int32 = 0
         Dim bits1 As Int32 = 1
         ' Mirrors the low num_switch bits so that bit 0 lands on the last switch. With 4 switches,
@@ -38,7 +38,7 @@ Public Class DratefenDipswitch
         ' skipped and every switch shows off.
         Dim bits As Int32 = &H1 << (num_switch - 1)
 
-        For mask1 = 0 To num_switch - 1
+        For i = 0 To num_switch - 1
             If valore And bits1 Then mask = mask Or bits
             bits1 <<= 1
             bits >>= 1
