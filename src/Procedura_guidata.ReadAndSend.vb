@@ -180,10 +180,6 @@ Partial Public Class Procedura_guidata
             Modbus.nRetry = 3
             Modbus.Timeout = Timeout
 
-            ' --- Inizializzo vettori
-            Dim RegsData(4) As Integer
-            Dim ByteData(4) As Byte
-
             ' --- Scrittura ---
             Init_AvanzamentoBarra(pBar1, 29)
 
